@@ -1,0 +1,52 @@
+Partial Class LOGIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlPos As Panel
+    Friend WithEvents MyTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents MyTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents pbKey As System.Windows.Forms.PictureBox
+    Friend WithEvents pbUserName As System.Windows.Forms.PictureBox
+    Friend WithEvents btCancel As System.Windows.Forms.Button
+    Friend WithEvents btKeyBoard As System.Windows.Forms.Button
+    Friend WithEvents btOk As System.Windows.Forms.Button
+    Friend WithEvents PanelSifreGir As Panel
+    Friend WithEvents PictureBoxHiddenUser As PictureBox
+    Friend WithEvents TextEditPassword As TextBox
+    Friend WithEvents TextEditUser As TextBox
+    Friend WithEvents lblKullanici As Label
+    Friend WithEvents PictureBoxProgress As PictureBox
+    Friend WithEvents lblParola As Label
+    Friend WithEvents PanelSirketVeModulSec As Panel
+    Friend WithEvents PictureBoxSirketFiltrele As PictureBox
+    Friend WithEvents SimpleButtonGiris As Button
+    Friend WithEvents ComboBoxEditYil As ComboBox
+    Friend WithEvents ComboBoxEditSirket As ComboBox
+    Friend WithEvents lblModul As Label
+    Friend WithEvents lblYil As Label
+    Friend WithEvents lblSirket As Label
+    Friend WithEvents ButtonSecenekler As Button
+    Friend WithEvents PanelDock As Panel
+    Friend WithEvents TextEditSqlPassword As TextBox
+    Friend WithEvents TextEditSqlUser As TextBox
+    Friend WithEvents TextEditSqlServer As TextBox
+    Friend WithEvents chkFormAyarlariniSil As CheckBox
+    Friend WithEvents chkGeciciDosyalariSil As CheckBox
+    Friend WithEvents lblGirisYapilirken As Label
+    Friend WithEvents lblDilTercihi As Label
+    Friend WithEvents lblYerelSqlParola As Label
+    Friend WithEvents lblYerelSqlKullaniciAdi As Label
+    Friend WithEvents lblYerelSqlSunucusu As Label
+    Friend WithEvents lblYerelWebSunucusu As Label
+    Friend WithEvents lblMerkezWebSunucusu As Label
+    Friend WithEvents ComboBoxEditServer2 As ComboBox
+    Friend WithEvents ComboBoxEditServer1 As ComboBox
+    Friend WithEvents ComboBoxEditDil As ComboBox
+    Friend WithEvents ComboBoxEditGorunum As ComboBox
+    Friend WithEvents GroupControlSecenekler As GroupBox
+    Friend WithEvents ComboBoxEditModul As ComboBox
+    Friend WithEvents BackgroundWorkerSifreKontrolEt As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorkerMesajKontrol As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorkerResimYukle As System.ComponentModel.BackgroundWorker
+    Friend WithEvents LabelControlMesaj As Label
+    Friend WithEvents BackgroundWorkerLoadExe As System.ComponentModel.BackgroundWorker
+End Class

@@ -1,0 +1,11 @@
+Option Strict Off
+Option Explicit On
+
+Namespace xmlServisYonetim
+
+    Partial Public Class Velvoro
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+
+    End Class
+
+End Namespace
