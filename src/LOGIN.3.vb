@@ -347,7 +347,7 @@ Partial Public Class LOGIN
             MODULE_GIRIS.Ayarlar.LocalSql.Password = TextEditSqlPassword.Text
             If TextEditSqlUser.Text <> "" OrElse TextEditSqlPassword.Text <> "" Then
                 MODULE_GIRIS.Ayarlar.LocalSql.Credentials =
-                    sifreleme3DES.Sifrele(TextEditSqlUser.Text & "~" & TextEditSqlPassword.Text, "ENCRYPTION_KEY_PLACEHOLDER")
+                    sifreleme3DES.Sifrele(TextEditSqlUser.Text & "~" & TextEditSqlPassword.Text, "Şifre")
             Else
                 MODULE_GIRIS.Ayarlar.LocalSql.Credentials = Nothing
             End If

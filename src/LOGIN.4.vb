@@ -139,7 +139,7 @@ CIKISYAP:
         Try
 
             dsLogin = New DataSet
-            Dim alinanBilgiler As DataSet
+            Dim alinanBilgiler As Byte()
             interf_servis.Credentials = LogonCredentials
             interf_servis.Url = Ayarlar.MerkezSunucu & defaultServisUrl1
 
@@ -191,7 +191,7 @@ CIKISYAP:
                     ' Set before the call, so it stays True even when the local attempt fails.
                     yerelSunucuyaGiris = True
                     interf_servis.Url = Ayarlar.YerelSunucu & defaultServisUrl2
-                    Dim alinanBilgiler As DataSet
+                    Dim alinanBilgiler As Byte()
                     ' Reuses the same proxy and credentials, changing only the URL.
                     alinanBilgiler = interf_servis.ff_girisKontrol(AktifUser, AktifUserPassword, "", Today.Year, Locale.TwoLetterISOLanguageName)
 
