@@ -298,7 +298,7 @@ Partial Public Class LOGIN
         End If
 
         'Property ları set ediyoruz. Diğer formlardan kullanacağız.
-        exeProgram = AppStartUpPath & "\" & modulExeAdi
+        exeProgram = Path.Combine(AppStartUpPath, modulExeAdi)
         Ayarlar.Giris.Modul = modulAdi
         Ayarlar.Giris.Sirket = ComboBoxEditSirket.Text
         ' When no year is shown, the previously saved year is kept.

@@ -47,7 +47,7 @@ Partial Public Class LOGIN
 
         For Each dosya As String In Directory.GetFiles(componentFolder, searchPattern, searchOption)
 
-            Dim sAnaDosyaIsmi As String = dosya.Replace(componentFolder, "")
+            Dim sAnaDosyaIsmi As String = dosya.Substring(componentFolder.Length).TrimStart("/"c).Replace("/", "\")
             Dim drDosyaBul As DataRow = dsLogin.Tables("Components").Select("dosyaadi='" & sAnaDosyaIsmi & "' and turu in ('" & turu & "') and netversiyon=" & netVersion).FirstOrDefault
             If drDosyaBul Is Nothing Then
                 TryGec(Sub()
