@@ -15,7 +15,7 @@ Partial Public Class LOGIN
                     Try
                         chkTestEnvironment.Enabled = False
                         AktifUserId = dsLogin.Tables("Kullanicilar").Rows(0)("id")
-                        dsLogin.WriteXml(GeciciPath & "\Velvoro." & AktifUser & ".xml")
+                        dsLogin.WriteXml(GeciciPath & "\Velvoro." & AktifUser & ".xml", XmlWriteMode.WriteSchema)
                     Catch ex As Exception
                         Select Case Ayarlar.Dil
                             Case "Türkçe"

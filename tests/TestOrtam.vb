@@ -19,22 +19,36 @@ Public Module TestOrtam
         Ayarlar.Oku()
     End Sub
 
+    Private ReadOnly isler As New Concurrent.BlockingCollection(Of Action)
+    Private formIsParcacigi As Thread
+
     ''' <summary>
     ''' Testi, programdaki gibi Windows Forms eşitleme bağlamı olan tek bir STA iş parçacığında çalıştırır.
+    ''' Mono'da eşitleme bağlamı ilk iş parçacığına bağlı kaldığından bütün testler aynı iş parçacığını kullanır.
     ''' </summary>
     Public Sub FormIsParcaciginda(islem As Action)
+        If formIsParcacigi Is Nothing Then
+            formIsParcacigi = New Thread(Sub()
+                                             SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                                             For Each i As Action In isler.GetConsumingEnumerable()
+                                                 i()
+                                             Next
+                                         End Sub) With {.IsBackground = True}
+            formIsParcacigi.SetApartmentState(ApartmentState.STA)
+            formIsParcacigi.Start()
+        End If
         Dim hata As Exception = Nothing
-        Dim t As New Thread(Sub()
-                                Try
-                                    SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-                                    islem()
-                                Catch ex As Exception
-                                    hata = ex
-                                End Try
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
+        Dim bitti As New ManualResetEventSlim
+        isler.Add(Sub()
+                      Try
+                          islem()
+                      Catch ex As Exception
+                          hata = ex
+                      Finally
+                          bitti.Set()
+                      End Try
+                  End Sub)
+        bitti.Wait()
         If hata IsNot Nothing Then Throw New Exception(hata.Message, hata)
     End Sub
 
@@ -90,3 +104,80 @@ Public Class MesajKutusu
         zamanlayici.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' Velvoro servis taklidini (stubs/VelvoroServis) verisinin bir kopyasıyla 127.0.0.1 üzerinde başlatır.
+''' </summary>
+Public Class StubSunucu
+    Implements IDisposable
+
+    Public Shared ReadOnly Kok As String = KokBul()
+    Public ReadOnly Port As Integer
+    Public ReadOnly VeriKlasoru As String = IO.Path.Combine(Klasor, "stubdata")
+    Private ReadOnly islem As Process
+
+    Public Sub New()
+        If IO.Directory.Exists(VeriKlasoru) Then IO.Directory.Delete(VeriKlasoru, True)
+        My.Computer.FileSystem.CopyDirectory(IO.Path.Combine(Kok, "stubs", "data"), VeriKlasoru)
+        IO.File.Copy(IO.Path.Combine(Kok, "stubs", "ModulProgrami", "bin", "Debug", "VelvoroModul.exe"), IO.Path.Combine(VeriKlasoru, "Components", "VelvoroModul.exe"))
+        Dim dinleyici As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        dinleyici.Start()
+        Port = CType(dinleyici.LocalEndpoint, Net.IPEndPoint).Port
+        dinleyici.Stop()
+        islem = Process.Start(New ProcessStartInfo("sh", "-c 'exec mono """ & IO.Path.Combine(Kok, "stubs", "VelvoroServis", "bin", "Debug", "VelvoroServis.exe") & """ " & Port & " """ & VeriKlasoru & """ > """ & VeriKlasoru & "/stub.log""'") With {.UseShellExecute = False})
+        Bekle(Function() IO.File.Exists(IO.Path.Combine(VeriKlasoru, "stub.log")) AndAlso IO.File.ReadAllText(IO.Path.Combine(VeriKlasoru, "stub.log")).Contains("Velvoro stub"))
+    End Sub
+
+    Public ReadOnly Property Adres As String
+        Get
+            Return "http://127.0.0.1:" & Port
+        End Get
+    End Property
+
+    Public Function SonKod() As String
+        Return IO.File.ReadAllLines(IO.Path.Combine(VeriKlasoru, "outbox.txt")).Last.Split(ControlChars.Tab)(2)
+    End Function
+
+    Private Shared Function KokBul() As String
+        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not IO.Directory.Exists(IO.Path.Combine(d, "stubs"))
+            d = IO.Path.GetDirectoryName(d.TrimEnd("/"c))
+        End While
+        Return d
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not islem.HasExited Then islem.Kill()
+        islem.WaitForExit()
+    End Sub
+End Class
+
+Public Module GirisYardimcisi
+
+    ''' <summary>
+    ''' Programın genel durumunu sıfırlar, ayar dosyasını yazar ve giriş penceresini açar.
+    ''' </summary>
+    Public Function GirisPenceresi(merkez As String, Optional yerel As String = "", Optional dil As String = "Türkçe") As LOGIN
+        OzelGiris = False : pos = False : Online = True : TestOrtami = False : dsLogin = Nothing : AktifUser = ""
+        AyarYaz("<VelvoroAyarlar><Dil>" & dil & "</Dil><MerkezSunucu>" & merkez & "</MerkezSunucu><YerelSunucu>" & yerel & "</YerelSunucu>" &
+                "<Sunucular><string>" & merkez & "</string>" & If(yerel = "", "", "<string>" & yerel & "</string>") & "</Sunucular></VelvoroAyarlar>")
+        Dim frm As New LOGIN
+        frm.Show()
+        Bekle(Function() False, 1)
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' Kullanıcı adı ve parolayı yazar, parola kutusunda Enter'a basar ve kontrolün bitmesini bekler.
+    ''' </summary>
+    Public Sub GirisYap(frm As LOGIN, kullanici As String, parola As String)
+        frm.TextEditUser.Text = kullanici
+        frm.TextEditPassword.Text = parola
+        frm.TextEditPassword.Focus()
+        Bekle(Function() frm.TextEditPassword.Focused, 2)
+        frm.SifreSorgula()
+        Bekle(Function() Not frm.BackgroundWorkerSifreKontrolEt.IsBusy AndAlso Not frm.PictureBoxProgress.Visible)
+        Bekle(Function() False, 1)
+    End Sub
+
+End Module
