@@ -115,7 +115,7 @@ Public Class SIFREDEGISTIR
                 End If
                 TabControl1.SelectedTab = TabPage1
                 Exit Sub
-            ElseIf txtYeniSifre.Text = AktifUserPassword Then
+            ElseIf txtYeniSifre.Enabled AndAlso txtYeniSifre.Text = AktifUserPassword Then
                 If dil <> "Türkçe" Then
                     MsgBox("Please choose different password from your old password.", MsgBoxStyle.Exclamation, "Warning")
                 Else

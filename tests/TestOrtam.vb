@@ -17,6 +17,8 @@ Public Module TestOrtam
         File.WriteAllText(Path.Combine(Klasor, "Velvoro.Ayarlar.xml"), xml)
         AppStartUpPath = Klasor
         Ayarlar.Oku()
+        ' Bir süreçte birden çok giriş penceresi açılır; her biri bir bağlantıyı açık bırakır.
+        Net.ServicePointManager.DefaultConnectionLimit = 20
     End Sub
 
     Private ReadOnly isler As New Concurrent.BlockingCollection(Of Action)
@@ -48,7 +50,7 @@ Public Module TestOrtam
                           bitti.Set()
                       End Try
                   End Sub)
-        bitti.Wait()
+        If Not bitti.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("Form iş parçacığı yanıt vermiyor.")
         If hata IsNot Nothing Then Throw New Exception(hata.Message, hata)
     End Sub
 
@@ -84,8 +86,23 @@ Public Class MesajKutusu
         zamanlayici.Start()
     End Sub
 
+    Private ReadOnly formIslemleri As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly islenenler As New List(Of Form)
+
+    ''' <summary>
+    ''' Verilen türden bir pencere (ör. SIFREDEGISTIR) açıldığında islem bir kez çalışır.
+    ''' </summary>
+    Public Sub FormGelince(formAdi As String, islem As Action(Of Form))
+        formIslemleri(formAdi) = islem
+    End Sub
+
     Private Sub zamanlayici_Tick(sender As Object, e As EventArgs) Handles zamanlayici.Tick
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If frm.Visible AndAlso formIslemleri.ContainsKey(frm.GetType().Name) AndAlso Not islenenler.Contains(frm) Then
+                islenenler.Add(frm)
+                Dim islem As Action(Of Form) = formIslemleri(frm.GetType().Name)
+                frm.BeginInvoke(Sub() islem(frm))
+            End If
             If frm.GetType().Name = "MessageBoxForm" AndAlso frm.Visible Then
                 Dim alan = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                 Metinler.Add(CStr(alan.GetValue(frm)))
@@ -93,6 +110,12 @@ Public Class MesajKutusu
             End If
         Next
     End Sub
+
+    Public ReadOnly Property Son As String
+        Get
+            Return Metinler.LastOrDefault
+        End Get
+    End Property
 
     Public ReadOnly Property Tumu As String
         Get
@@ -166,6 +189,13 @@ Public Module GirisYardimcisi
         Bekle(Function() False, 1)
         Return frm
     End Function
+
+    ''' <summary>
+    ''' Formun kendi olay yordamını, pencere sisteminin çağıracağı gibi çağırır.
+    ''' </summary>
+    Public Sub Olay(nesne As Object, yordam As String, Optional e As EventArgs = Nothing)
+        nesne.GetType().GetMethod(yordam, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(nesne, {nesne, If(e, EventArgs.Empty)})
+    End Sub
 
     ''' <summary>
     ''' Kullanıcı adı ve parolayı yazar, parola kutusunda Enter'a basar ve kontrolün bitmesini bekler.

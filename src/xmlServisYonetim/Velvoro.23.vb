@@ -9,7 +9,7 @@ Namespace xmlServisYonetim
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("https://api.portal.example/ff_ikiAdimliDogrulamaKoduKontrol", RequestNamespace:="https://api.portal.example", ResponseNamespace:="https://api.portal.example", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("https://root.velvoro.com/ff_ikiAdimliDogrulamaKoduKontrol", RequestNamespace:="https://root.velvoro.com", ResponseNamespace:="https://root.velvoro.com", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ff_ikiAdimliDogrulamaKoduKontrol(ByVal kullaniciid As Integer, ByVal code As String, ByVal sNo As String, ByVal y As Integer, ByVal dil As String) As String
             ' Invoke finds this method's SOAP metadata by the name string, so the string must
             ' equal the function name exactly. The array must list the values in the same order as
@@ -62,7 +62,7 @@ Namespace xmlServisYonetim
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("https://api.portal.example/ff_kullaniciSifreDegistirBilgileriGuncelle", RequestNamespace:="https://api.portal.example", ResponseNamespace:="https://api.portal.example", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("https://root.velvoro.com/ff_kullaniciSifreDegistirBilgileriGuncelle", RequestNamespace:="https://root.velvoro.com", ResponseNamespace:="https://root.velvoro.com", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ff_kullaniciSifreDegistirBilgileriGuncelle(<System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> ByVal dsSinif() As Byte, ByVal sNo As String, ByVal y As Integer, ByVal dil As String) As String
             ' dsSinif goes on the wire as base64, a third larger than the raw bytes: 30,000 bytes
             ' become 40,000 characters.
