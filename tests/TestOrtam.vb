@@ -143,6 +143,7 @@ Public Class StubSunucu
         If IO.Directory.Exists(VeriKlasoru) Then IO.Directory.Delete(VeriKlasoru, True)
         My.Computer.FileSystem.CopyDirectory(IO.Path.Combine(Kok, "stubs", "data"), VeriKlasoru)
         IO.File.Copy(IO.Path.Combine(Kok, "stubs", "ModulProgrami", "bin", "Debug", "VelvoroModul.exe"), IO.Path.Combine(VeriKlasoru, "Components", "VelvoroModul.exe"))
+        IO.File.Copy(GetType(LOGIN).Assembly.Location, IO.Path.Combine(VeriKlasoru, "Components", "AlriTro.exe"))
         Dim dinleyici As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         dinleyici.Start()
         Port = CType(dinleyici.LocalEndpoint, Net.IPEndPoint).Port
@@ -186,6 +187,7 @@ Public Module GirisYardimcisi
                 "<Sunucular><string>" & merkez & "</string>" & If(yerel = "", "", "<string>" & yerel & "</string>") & "</Sunucular></VelvoroAyarlar>")
         Dim frm As New LOGIN
         frm.Show()
+        frm.Activate()
         Bekle(Function() False, 1)
         Return frm
     End Function
