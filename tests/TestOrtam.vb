@@ -195,8 +195,8 @@ Public Module GirisYardimcisi
     ''' <summary>
     ''' Formun kendi olay yordamını, pencere sisteminin çağıracağı gibi çağırır.
     ''' </summary>
-    Public Sub Olay(nesne As Object, yordam As String, Optional e As EventArgs = Nothing)
-        nesne.GetType().GetMethod(yordam, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(nesne, {nesne, If(e, EventArgs.Empty)})
+    Public Sub Olay(nesne As Object, yordam As String, Optional e As EventArgs = Nothing, Optional gonderen As Object = Nothing)
+        nesne.GetType().GetMethod(yordam, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(nesne, {If(gonderen, nesne), If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>
