@@ -181,8 +181,8 @@ Public Module GirisYardimcisi
     ''' <summary>
     ''' Programın genel durumunu sıfırlar, ayar dosyasını yazar ve giriş penceresini açar.
     ''' </summary>
-    Public Function GirisPenceresi(merkez As String, Optional yerel As String = "", Optional dil As String = "Türkçe") As LOGIN
-        OzelGiris = False : pos = False : Online = True : TestOrtami = False : dsLogin = Nothing : AktifUser = ""
+    Public Function GirisPenceresi(merkez As String, Optional yerel As String = "", Optional dil As String = "Türkçe", Optional posModu As Boolean = False) As LOGIN
+        OzelGiris = False : pos = posModu : Online = True : TestOrtami = False : dsLogin = Nothing : AktifUser = ""
         AyarYaz("<VelvoroAyarlar><Dil>" & dil & "</Dil><MerkezSunucu>" & merkez & "</MerkezSunucu><YerelSunucu>" & yerel & "</YerelSunucu>" &
                 "<Sunucular><string>" & merkez & "</string>" & If(yerel = "", "", "<string>" & yerel & "</string>") & "</Sunucular></VelvoroAyarlar>")
         Dim frm As New LOGIN
