@@ -206,12 +206,12 @@ Partial Public Class LOGIN
                 If TextEditPassword.Focused Then
                     ' An empty password moves focus on instead of starting a check.
                     If TextEditPassword.Text = "" Then
-                        SendKeys.Send("{TAB}")
+                        SelectNextControl(ActiveControl, True, True, True, True)
                         Exit Select
                     End If
                     SifreSorgula()
                 Else
-                    SendKeys.Send("{TAB}")
+                    SelectNextControl(ActiveControl, True, True, True, True)
                 End If
             Case Windows.Forms.Keys.Escape
                 HideGroupBoxControls(Nothing, Nothing)

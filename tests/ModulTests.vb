@@ -146,14 +146,16 @@ Public Class ModulTests
     End Sub
 
     <Fact>
-    Public Sub Job17_EnterInThePasswordBoxLogsIn()
+    Public Sub Job17_EnterMovesOnAndLogsInFromThePasswordBox()
         FormIsParcaciginda(
             Sub()
                 Using stub As New StubSunucu, mesajlar As New MesajKutusu, frm As LOGIN = GirisPenceresi(stub.Adres)
                     frm.TextEditUser.Text = "ali"
+                    frm.TextEditUser.Focus()
+                    Bekle(Function() frm.TextEditUser.Focused, 2)
+                    Olay(frm, "LOGIN_KeyDown", New KeyEventArgs(Keys.Enter))
+                    Assert.True(Bekle(Function() frm.TextEditPassword.Focused, 3))
                     frm.TextEditPassword.Text = "Ali.12345!"
-                    frm.TextEditPassword.Focus()
-                    Bekle(Function() frm.TextEditPassword.Focused, 2)
                     Olay(frm, "LOGIN_KeyDown", New KeyEventArgs(Keys.Enter))
                     Assert.True(Bekle(Function() frm.PanelSirketVeModulSec.Visible))
                 End Using

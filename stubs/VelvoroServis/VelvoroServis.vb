@@ -237,6 +237,7 @@ Module VelvoroServis
 
     Private Sub Yaz(ctx As HttpListenerContext, durum As Integer, tur As String, veri As Byte())
         ctx.Response.StatusCode = durum
+        ctx.Response.KeepAlive = False
         ctx.Response.ContentType = tur
         ctx.Response.ContentLength64 = veri.Length
         ctx.Response.OutputStream.Write(veri, 0, veri.Length)
