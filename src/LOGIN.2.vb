@@ -125,6 +125,8 @@ Partial Public Class LOGIN
             Dim myAuth As String() = Ac(Ayarlar.LocalSql.Credentials, "Şifre").Split("~"c)
             TextEditSqlUser.Text = myAuth(0)
             If myAuth.Length > 1 Then TextEditSqlPassword.Text = myAuth(1)
+            Ayarlar.LocalSql.UserName = TextEditSqlUser.Text
+            Ayarlar.LocalSql.Password = TextEditSqlPassword.Text
 
             ' The saved servers can only be selected after both lists have been filled.
             ComboBoxEditServer1.SelectedItem = Ayarlar.MerkezSunucu

@@ -1,12 +1,14 @@
 #!/usr/bin/env bash
-# Builds AlriTro and the stubs, starts the Velvoro service stub on 127.0.0.1:$PORT, starts AlriTro
-# with a settings file whose central server is the stub, and stops the stub when AlriTro ends.
+# Builds AlriTro and the stubs, starts the Velvoro service stub on 127.0.0.1:$PORT and the SQL Server
+# stand-in on 127.0.0.1,$SQLPORT (user $SQLUSER, password $SQLPASS), starts AlriTro with a settings
+# file whose central server and local SQL Server are these, and stops both when AlriTro ends.
 # Arguments are handed to AlriTro (for example: pos). The run folder is kept between starts.
 set -euo pipefail
 top=$(cd "$(dirname "$0")/.." && pwd)
 PORT=${PORT:-8089}
+SQLPORT=${SQLPORT:-14330} SQLUSER=${SQLUSER:-velvoro} SQLPASS=${SQLPASS:-Sql.12345}
 RUN=${VELVORO_RUN:-/tmp/velvoro}
-for p in src stubs/VelvoroServis stubs/ModulProgrami; do dotnet build -nologo -v q "$top/$p" >/dev/null; done
+for p in src stubs/VelvoroServis stubs/ModulProgrami stubs/SqlSunucu; do dotnet build -nologo -v q "$top/$p" >/dev/null; done
 mkdir -p "$RUN/app"
 cp -r "$top/src/bin/Debug/." "$RUN/app/"
 if [ ! -d "$RUN/data" ]; then
@@ -14,19 +16,22 @@ if [ ! -d "$RUN/data" ]; then
   cp "$top/stubs/ModulProgrami/bin/Debug/VelvoroModul.exe" "$RUN/data/Components/"
   cp "$top/src/bin/Debug/AlriTro.exe" "$RUN/data/Components/"
 fi
-if ! grep -q "127.0.0.1:$PORT" "$RUN/app/Velvoro.Ayarlar.xml"; then
+if ! grep -q "127.0.0.1:$PORT" "$RUN/app/Velvoro.Ayarlar.xml" || ! grep -q "127.0.0.1,$SQLPORT" "$RUN/app/Velvoro.Ayarlar.xml"; then
   cat > "$RUN/app/Velvoro.Ayarlar.xml" <<XML
 <?xml version="1.0" encoding="utf-8"?>
 <VelvoroAyarlar>
   <Dil>Türkçe</Dil>
   <MerkezSunucu>http://127.0.0.1:$PORT</MerkezSunucu>
   <Sunucular><string>http://127.0.0.1:$PORT</string></Sunucular>
+  <LocalSql><Adres>127.0.0.1,$SQLPORT</Adres></LocalSql>
 </VelvoroAyarlar>
 XML
 fi
 mono "$top/stubs/VelvoroServis/bin/Debug/VelvoroServis.exe" "$PORT" "$RUN/data" > "$RUN/stub.log" 2>&1 &
 stub=$!
-trap 'kill $stub 2>/dev/null' EXIT
+mono "$top/stubs/SqlSunucu/bin/Debug/SqlSunucu.exe" "$SQLPORT" "$SQLUSER" "$SQLPASS" > "$RUN/sql.log" 2>&1 &
+sql=$!
+trap 'kill $stub $sql 2>/dev/null' EXIT
 sleep 1
 cd "$RUN/app"
 export MONO_IOMAP=all

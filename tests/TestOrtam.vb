@@ -67,6 +67,13 @@ Public Module TestOrtam
         Return kosul()
     End Function
 
+    Public Function BosPort() As Integer
+        Dim dinleyici As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        dinleyici.Start()
+        BosPort = CType(dinleyici.LocalEndpoint, Net.IPEndPoint).Port
+        dinleyici.Stop()
+    End Function
+
 End Module
 
 ''' <summary>
@@ -144,10 +151,7 @@ Public Class StubSunucu
         My.Computer.FileSystem.CopyDirectory(IO.Path.Combine(Kok, "stubs", "data"), VeriKlasoru)
         IO.File.Copy(IO.Path.Combine(Kok, "stubs", "ModulProgrami", "bin", "Debug", "VelvoroModul.exe"), IO.Path.Combine(VeriKlasoru, "Components", "VelvoroModul.exe"))
         IO.File.Copy(GetType(LOGIN).Assembly.Location, IO.Path.Combine(VeriKlasoru, "Components", "AlriTro.exe"))
-        Dim dinleyici As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        dinleyici.Start()
-        Port = CType(dinleyici.LocalEndpoint, Net.IPEndPoint).Port
-        dinleyici.Stop()
+        Port = BosPort()
         islem = Process.Start(New ProcessStartInfo("sh", "-c 'exec mono """ & IO.Path.Combine(Kok, "stubs", "VelvoroServis", "bin", "Debug", "VelvoroServis.exe") & """ " & Port & " """ & VeriKlasoru & """ > """ & VeriKlasoru & "/stub.log""'") With {.UseShellExecute = False})
         Bekle(Function() IO.File.Exists(IO.Path.Combine(VeriKlasoru, "stub.log")) AndAlso IO.File.ReadAllText(IO.Path.Combine(VeriKlasoru, "stub.log")).Contains("Velvoro stub"))
     End Sub
@@ -176,15 +180,41 @@ Public Class StubSunucu
     End Sub
 End Class
 
+''' <summary>
+''' Yerel SQL Server taklidini (stubs/SqlSunucu) verilen veritabanlarıyla 127.0.0.1 üzerinde başlatır.
+''' </summary>
+Public Class SqlSunucu
+    Implements IDisposable
+
+    Public Const Kullanici As String = "velvoro"
+    Public Const Parola As String = "Sql.12345"
+    Public ReadOnly Adres As String
+    Private ReadOnly islem As Process
+
+    Public Sub New(Optional veritabanlari As String = "pmSISTEM;pmOTEL")
+        Dim port As Integer = BosPort()
+        Adres = "127.0.0.1," & port
+        islem = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(StubSunucu.Kok, "stubs", "SqlSunucu", "bin", "Debug", "SqlSunucu.exe") & """ " & port & " " & Kullanici & " " & Parola & " " & veritabanlari) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        ' İlk satır, dinlemeye başladığında yazılır.
+        islem.StandardOutput.ReadLine()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not islem.HasExited Then islem.Kill()
+        islem.WaitForExit()
+    End Sub
+End Class
+
 Public Module GirisYardimcisi
 
     ''' <summary>
     ''' Programın genel durumunu sıfırlar, ayar dosyasını yazar ve giriş penceresini açar.
     ''' </summary>
-    Public Function GirisPenceresi(merkez As String, Optional yerel As String = "", Optional dil As String = "Türkçe", Optional posModu As Boolean = False) As LOGIN
+    Public Function GirisPenceresi(merkez As String, Optional yerel As String = "", Optional dil As String = "Türkçe", Optional posModu As Boolean = False, Optional yerelSql As String = "") As LOGIN
         OzelGiris = False : pos = posModu : Online = True : TestOrtami = False : dsLogin = Nothing : AktifUser = ""
         AyarYaz("<VelvoroAyarlar><Dil>" & dil & "</Dil><MerkezSunucu>" & merkez & "</MerkezSunucu><YerelSunucu>" & yerel & "</YerelSunucu>" &
-                "<Sunucular><string>" & merkez & "</string>" & If(yerel = "", "", "<string>" & yerel & "</string>") & "</Sunucular></VelvoroAyarlar>")
+                "<Sunucular><string>" & merkez & "</string>" & If(yerel = "", "", "<string>" & yerel & "</string>") & "</Sunucular>" &
+                If(yerelSql = "", "", "<LocalSql><Adres>" & yerelSql & "</Adres><Credentials>" & sifreleme3DES.Sifrele(SqlSunucu.Kullanici & "~" & SqlSunucu.Parola, "Şifre") & "</Credentials></LocalSql>") & "</VelvoroAyarlar>")
         Dim frm As New LOGIN
         frm.Show()
         frm.Activate()
