@@ -54,9 +54,13 @@ Partial Public Class LOGIN
         For Each p As Process In processes
             ' The running process name is the pattern, so this matches when processName starts
             ' with it; "AlriTro.exe" matches a process named "AlriTro".
-            If processName Like p.ProcessName & "*" Then
-                Return True
-            End If
+            ' A process that ends during the scan has no name to read; it is skipped.
+            Try
+                If processName Like p.ProcessName & "*" Then
+                    Return True
+                End If
+            Catch ex As InvalidOperationException
+            End Try
         Next
         Return False
     End Function

@@ -136,6 +136,7 @@ Partial Public Class LOGIN
                                         MsgBox("You cannot login to the system without setting your password!", MsgBoxStyle.Critical, "Warning")
                                 End Select
                                 Application.Exit()
+                                Exit Sub
                             End If
                         End If
                     ElseIf bSifreYenilenmeli Then
@@ -178,6 +179,7 @@ Partial Public Class LOGIN
                                     MsgBox("You cannot login to the system without changing your password!", MsgBoxStyle.Critical, "Warning")
                             End Select
                             Application.Exit()
+                            Exit Sub
                         End If
                         'Kullanıcının eposta, telefon, birim bilgileri yoksa
                     ElseIf KullaniciEposta = "" Or KullaniciTelefon = "" Or KullaniciBirimi.Length < 2 Or
@@ -227,6 +229,7 @@ Partial Public Class LOGIN
                                     MsgBox("You cannot login to the system without update your missing informations!", MsgBoxStyle.Critical, "Warning")
                             End Select
                             Application.Exit()
+                            Exit Sub
                         End If
                     Else
                         SifresiniKaydet()

@@ -126,7 +126,17 @@ Public Class ModulTests
                     frm.chkFormAyarlariniSil.Checked = True
                     frm.chkSistemTanimDosyalariniSil.Checked = True
                     frm.ComboBoxEditSirket.SelectedItem = "Şube Ltd."
+                    ' Kısa ömürlü süreçler, güncelleme kontrolü süreçleri tararken biter.
+                    Dim surecUret As Boolean = True
+                    Dim uretici As New Threading.Thread(Sub()
+                                                            While surecUret
+                                                                Process.Start("true").WaitForExit()
+                                                            End While
+                                                        End Sub)
+                    uretici.Start()
                     frm.SimpleButtonGiris.PerformClick()
+                    surecUret = False
+                    uretici.Join()
                     Dim argumanlar As String = IO.Path.Combine(Klasor, "VelvoroModul.args")
                     Bekle(Function() IO.File.Exists(argumanlar), 60)
                     Assert.Equal("", mesajlar.Tumu)

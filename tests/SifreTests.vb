@@ -69,6 +69,25 @@ Public Class SifreTests
     End Sub
 
     <Fact>
+    Public Sub Job11_ClosingTheFormWithoutSavingEndsTheLogin()
+        FormIsParcaciginda(
+            Sub()
+                Using stub As New StubSunucu
+                    For Each kullanici As String() In {({"yeni", "velvoro"}), ({"eski", "Eski.12345!"}), ({"eksik", "Eksik.12345!"})}
+                        Using mesajlar As New MesajKutusu, frm As LOGIN = GirisPenceresi(stub.Adres)
+                            mesajlar.FormGelince("SIFREDEGISTIR", Sub(f) f.Close())
+                            GirisYap(frm, kullanici(0), kullanici(1))
+                            Assert.Contains("sisteme girişiniz yapıl", mesajlar.Son)
+                            Assert.True(frm.IsDisposed)
+                            ' Program kapanır; modül seçimine geçilmez.
+                            Assert.Empty(frm.ComboBoxEditModul.Items)
+                        End Using
+                    Next
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Job11_PasswordAndProfileRules()
         FormIsParcaciginda(
             Sub()

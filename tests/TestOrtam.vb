@@ -17,8 +17,6 @@ Public Module TestOrtam
         File.WriteAllText(Path.Combine(Klasor, "Velvoro.Ayarlar.xml"), xml)
         AppStartUpPath = Klasor
         Ayarlar.Oku()
-        ' Bir süreçte birden çok giriş penceresi açılır; her biri bir bağlantıyı açık bırakır.
-        Net.ServicePointManager.DefaultConnectionLimit = 20
     End Sub
 
     Private ReadOnly isler As New Concurrent.BlockingCollection(Of Action)
