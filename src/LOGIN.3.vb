@@ -40,6 +40,10 @@ Partial Public Class LOGIN
 
     Private Sub BackgroundWorkerMesajKontrol_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerMesajKontrol.RunWorkerCompleted
         If mesaj = "" Then
+            LabelControlMesaj.Visible = False
+        Else
+            LabelControlMesaj.Text = mesaj
+            LabelControlMesaj.Visible = True
         End If
         RenkDegistir()
     End Sub
@@ -145,7 +149,7 @@ Partial Public Class LOGIN
                     Call SetAktifCultureInfo("fr-FR")
                     Me.Text = "Velvoro Connexion v" & AppVersion
                     ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skins1)
-                    PictureBoxSirketFiltrele.Tag = "Afficher toutes les entreprises"
+                    PictureBoxSirketFiltrele.Tag = "Montrer Toutes les Sociétés"
 
                     lblGorunum.Text = "La Peau"
                     lblMerkezWebSunucusu.Text = "Serveur Web Central"
@@ -336,7 +340,7 @@ Partial Public Class LOGIN
             MODULE_GIRIS.Ayarlar.MerkezSunucu = ComboBoxEditServer1.SelectedItem?.ToString()
             MODULE_GIRIS.Ayarlar.YerelSunucu = ComboBoxEditServer2.SelectedItem?.ToString()
             MODULE_GIRIS.Ayarlar.Sunucular.Clear()
-            For Each srvr As String In ComboBoxEditServer1.Items
+            For Each srvr As String In ComboBoxEditServer1.Items.Cast(Of String).Union(ComboBoxEditServer2.Items.Cast(Of String))
                 If srvr <> "" Then
                     MODULE_GIRIS.Ayarlar.Sunucular.Add(srvr)
                 End If

@@ -213,6 +213,7 @@ Partial Public Class LOGIN
                         yenisifre.txtTelefon.Text = KullaniciTelefon
                         yenisifre.txtFaks.Text = KullaniciFaks
                         yenisifre.txtMernis.Text = KullaniciMernis
+                        yenisifre.yabanciuyruklu = YabanciUyruklu
                         yenisifre.TabControl1.SelectedIndex = 1
                         yenisifre.ShowDialog()
                         If yenisifre.DialogResult <> DialogResult.OK Then
@@ -306,6 +307,7 @@ Partial Public Class LOGIN
                     End Select
                     If MsgBox(UyariMesaji, MsgBoxStyle.YesNo, MesajBaslik) = MsgBoxResult.Yes Then
                         Try
+                            dsLogin = New DataSet
                             dsLogin.ReadXml(GeciciPath & "\Velvoro." & AktifUser & ".xml")
                             Online = False
                             AktifUser = AktifUser

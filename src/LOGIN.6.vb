@@ -175,7 +175,6 @@ Partial Public Class LOGIN
         If Not pos Then 'Eğer POS ikazı girilmediyse.
             If ComboBoxEditModul.SelectedIndex >= 0 Then modulAdi = ComboBoxEditModul.SelectedItem 'Bu modul adımız.
         Else 'yani pos ise
-            pnlPos.Visible = False
             modulAdi = "SATIŞ NOKTASI"
         End If
 
@@ -328,6 +327,8 @@ Partial Public Class LOGIN
             Exit Sub
         End If
 
+        ' The POS panel holds the boxes and the button; it goes only once every check has passed.
+        If pos Then pnlPos.Visible = False
         girisYapiliyor = True
         LoginProgressGoster()
         mesajlar.Clear()

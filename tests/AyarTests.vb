@@ -54,6 +54,10 @@ Public Class AyarTests
                     Assert.DoesNotContain(adres, frm.ComboBoxEditServer1.Items.Cast(Of String))
                     Assert.DoesNotContain(adres, Kayitli())
 
+                    adres = "http://127.0.0.1:7002"
+                    Olay(frm, "ComboBoxEditServer_KeyDown", New KeyEventArgs(Keys.Add), frm.ComboBoxEditServer2)
+                    Assert.Contains("<YerelSunucu>" & adres & "</YerelSunucu>", Kayitli())
+
                     frm.TextEditSqlServer.Text = "127.0.0.1,1433"
                     frm.TextEditSqlUser.Text = "sa"
                     frm.TextEditSqlPassword.Text = "Gizli.123"
@@ -65,6 +69,7 @@ Public Class AyarTests
                     Assert.Equal("127.0.0.1,1433", frm.TextEditSqlServer.Text)
                     Assert.Equal("sa", frm.TextEditSqlUser.Text)
                     Assert.Equal("Gizli.123", frm.TextEditSqlPassword.Text)
+                    Assert.Equal("http://127.0.0.1:7002", frm.ComboBoxEditServer2.SelectedItem)
                 End Using
             End Sub)
     End Sub
@@ -79,6 +84,8 @@ Public Class AyarTests
                         Assert.True(Bekle(Function() IO.File.Exists(ResimDosyaAdiTmpPath) AndAlso Ayarlar.Giris.MesajRenk = "Sarı"))
                         Bekle(Function() False, 1)
                         Assert.Equal(Color.Yellow.ToArgb, frm.LabelControlMesaj.ForeColor.ToArgb)
+                        Assert.True(frm.LabelControlMesaj.Visible)
+                        Assert.Equal("Velvoro test sunucusu.", frm.LabelControlMesaj.Text)
                         Assert.Contains("<MesajRenk>Sarı</MesajRenk>", Kayitli())
                         Assert.Contains("<LogoRenk>Beyaz</LogoRenk>", Kayitli())
                         Using resim As Image = Image.FromFile(ResimDosyaAdiTmpPath)
@@ -88,7 +95,7 @@ Public Class AyarTests
                     End Using
                     Using frm As LOGIN = GirisPenceresi("http://127.0.0.1:9")
                         Assert.True(IO.File.Exists(ResimDosyaAdiPath))
-                        Assert.True(Bekle(Function() CStr(GetType(LOGIN).GetField("mesaj", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm)).Contains("Merkez sunucuyla bağlantı")))
+                        Assert.True(Bekle(Function() frm.LabelControlMesaj.Text.Contains("Merkez sunucuyla bağlantı")))
                     End Using
                 End Using
             End Sub)

@@ -66,6 +66,12 @@ Public Class GirisTests
                     Assert.True(frm.PanelSirketVeModulSec.Visible)
                     Assert.Contains("MUHASEBE", frm.ComboBoxEditModul.Items.Cast(Of String))
                 End Using
+                ' Yerel sunucu da tanımlı ve kapalıyken çevrimdışı giriş aynı çalışır.
+                Using mesajlar As New MesajKutusu, frm As LOGIN = GirisPenceresi("http://127.0.0.1:9", "http://127.0.0.1:10")
+                    GirisYap(frm, "ali", "Ali.12345!")
+                    Assert.Contains("Yerel sunucuya bağlantı kurulamadı", mesajlar.Tumu)
+                    Assert.True(frm.PanelSirketVeModulSec.Visible, mesajlar.Tumu)
+                End Using
             End Sub)
     End Sub
 

@@ -66,6 +66,9 @@ Public Class ModulTests
                     Assert.Equal({"Merkez A.Ş.", "Şube Ltd.", "Eski Ticaret"}, frm.ComboBoxEditSirket.Items.Cast(Of String))
                     Olay(frm, "PictureBoxSirketFiltrele_Click")
                     Assert.Equal({"Merkez A.Ş.", "Şube Ltd."}, frm.ComboBoxEditSirket.Items.Cast(Of String))
+                    frm.ComboBoxEditDil.SelectedItem = "Français"
+                    Olay(frm, "PictureBoxSirketFiltrele_Click")
+                    Assert.Equal({"Merkez A.Ş.", "Şube Ltd.", "Eski Ticaret"}, frm.ComboBoxEditSirket.Items.Cast(Of String))
                     frm.ComboBoxEditSirket.SelectedItem = "Şube Ltd."
                     Assert.Equal({2026, 2025}, frm.ComboBoxEditYil.Items.Cast(Of Integer))
                     frm.ComboBoxEditModul.SelectedItem = "YÖNETİM"

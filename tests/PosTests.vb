@@ -36,6 +36,16 @@ Public Class PosTests
                     Assert.Equal("SATIŞ NOKTASI", modulAdi)
                     Assert.EndsWith("~" & Today.Year & "~1~8~kasa~Kasa.12345!", IO.File.ReadAllText(argumanlar))
                 End Using
+                ' Satış noktası yetkisi olmayan kullanıcı reddedilir ve POS panelinde kalır.
+                Using stub As New StubSunucu, mesajlar As New MesajKutusu, frm As LOGIN = GirisPenceresi(stub.Adres, posModu:=True)
+                    frm.MyTextBox1.Text = "ali"
+                    frm.MyTextBox2.Text = "Ali.12345!"
+                    frm.btOk.PerformClick()
+                    Assert.True(Bekle(Function() frm.SimpleButtonGiris.Parent Is frm.pnlPos), mesajlar.Tumu)
+                    frm.SimpleButtonGiris.PerformClick()
+                    Assert.Contains("SATIŞ NOKTASI modülünü kullanma izniniz yok", mesajlar.Son)
+                    Assert.True(frm.pnlPos.Visible)
+                End Using
             End Sub)
     End Sub
 

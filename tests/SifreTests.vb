@@ -59,11 +59,22 @@ Public Class SifreTests
                         Assert.False(sifreKutusuAcik)
                         Assert.True(frm.PanelSirketVeModulSec.Visible, mesajlar.Tumu)
                     End Using
+                    ' Yabancı uyruklu kullanıcıdan kimlik numarası istenmez.
+                    Using mesajlar As New MesajKutusu, frm As LOGIN = GirisPenceresi(stub.Adres)
+                        mesajlar.FormGelince("SIFREDEGISTIR", Sub(f)
+                                                                    CType(f, SIFREDEGISTIR).txtEposta.Text = "yabanci@vendor.example"
+                                                                    CType(f, SIFREDEGISTIR).ButtonKaydet.PerformClick()
+                                                                End Sub)
+                        GirisYap(frm, "yabanci", "Yabanci.12345!")
+                        Bekle(Function() frm.PanelSirketVeModulSec.Visible)
+                        Assert.True(frm.PanelSirketVeModulSec.Visible, mesajlar.Tumu)
+                    End Using
                     Dim kayitlar As New DataSet
                     kayitlar.ReadXml(IO.Path.Combine(stub.VeriKlasoru, "Velvoro.xml"))
                     Dim eksik As DataRow = kayitlar.Tables("Kullanicilar").Select("kullaniciadi='eksik'")(0)
                     Assert.Equal("kullanici@vendor.example", eksik("eposta"))
                     Assert.Equal("12345678901", eksik("tckimlikno"))
+                    Assert.Equal("yabanci@vendor.example", kayitlar.Tables("Kullanicilar").Select("kullaniciadi='yabanci'")(0)("eposta"))
                 End Using
             End Sub)
     End Sub
