@@ -23,19 +23,19 @@ Public Class MyKeyboard
 
         For r As Integer = 0 To satirlar.Length - 1
             For c As Integer = 0 To satirlar(r).Length - 1
-                Dim tus As Button = TusEkle(satirlar(r)(c).ToString, 6 + r * 30 + c * 78, 62 + r * 72, 76)
+                Dim tus As Button = TusEkle(satirlar(r)(c).ToString, 6 + r * 20 + c * 76, 62 + r * 60, 74)
                 AddHandler tus.Click, Sub(s As Object, e As EventArgs) Yaz(CType(s, Button).Text)
                 If Char.IsLetter(satirlar(r)(c)) Then harfTuslari.Add(tus)
             Next
         Next
-        AddHandler TusEkle("Shift", 6, 62 + 5 * 72, 150).Click, Sub() ShiftDegistir()
-        AddHandler TusEkle(" ", 160, 62 + 5 * 72, 460).Click, Sub() Yaz(" ")
-        AddHandler TusEkle("←", 624, 62 + 5 * 72, 150).Click, Sub() Sil()
-        AddHandler TusEkle("Enter", 778, 62 + 5 * 72, 218).Click, Sub() RaiseEvent YaziYazildi(TextBox1.Text)
+        AddHandler TusEkle("Shift", 6, 62 + 5 * 60, 150).Click, Sub() ShiftDegistir()
+        AddHandler TusEkle(" ", 160, 62 + 5 * 60, 460).Click, Sub() Yaz(" ")
+        AddHandler TusEkle("←", 624, 62 + 5 * 60, 150).Click, Sub() Sil()
+        AddHandler TusEkle("Enter", 778, 62 + 5 * 60, 218).Click, Sub() RaiseEvent YaziYazildi(TextBox1.Text)
     End Sub
 
     Private Function TusEkle(yazi As String, x As Integer, y As Integer, genislik As Integer) As Button
-        Dim tus As New Button With {.Text = yazi, .Location = New Point(x, y), .Size = New Size(genislik, 66), .TabStop = False,
+        Dim tus As New Button With {.Text = yazi, .Location = New Point(x, y), .Size = New Size(genislik, 56), .TabStop = False,
                                     .Font = New Font("Microsoft Sans Serif", 18.0!, FontStyle.Bold)}
         Me.Controls.Add(tus)
         Return tus

@@ -10,7 +10,8 @@ SQLPORT=${SQLPORT:-14330} SQLUSER=${SQLUSER:-velvoro} SQLPASS=${SQLPASS:-Sql.123
 RUN=${VELVORO_RUN:-/tmp/velvoro}
 for p in src stubs/VelvoroServis stubs/ModulProgrami stubs/SqlSunucu; do dotnet build -nologo -v q "$top/$p" >/dev/null; done
 mkdir -p "$RUN/app"
-cp -r "$top/src/bin/Debug/." "$RUN/app/"
+# The settings file the program saved is kept; the plain one of the build is not copied over it.
+find "$top/src/bin/Debug" -mindepth 1 -maxdepth 1 ! -name Velvoro.Ayarlar.xml -exec cp -r {} "$RUN/app/" \;
 if [ ! -d "$RUN/data" ]; then
   cp -r "$top/stubs/data" "$RUN/data"
   cp "$top/stubs/ModulProgrami/bin/Debug/VelvoroModul.exe" "$RUN/data/Components/"

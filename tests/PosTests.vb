@@ -1,15 +1,23 @@
 Public Class PosTests
 
     ''' <summary>
+    ''' Ekran klavyesinin bir tuşuna basar; tuş klavyenin görünen alanında olmalıdır.
+    ''' </summary>
+    Private Shared Sub TusaBas(klavye As MyKeyboard, yazi As String)
+        Dim tus As Button = klavye.Controls.OfType(Of Button).First(Function(b) b.Text = yazi)
+        Assert.True(klavye.ClientRectangle.Contains(tus.Bounds), yazi & " tuşu klavyenin dışında: " & tus.Bounds.ToString)
+        tus.PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' Metni ekran klavyesinin tuşlarına basarak yazar; büyük harf için Shift'e basar.
     ''' </summary>
     Private Shared Sub TuslaraBas(klavye As MyKeyboard, metin As String)
-        Dim bas = Sub(yazi As String) klavye.Controls.OfType(Of Button).First(Function(b) b.Text = yazi).PerformClick()
         For Each c As Char In metin
             If Char.IsUpper(c) Then
-                bas("Shift") : bas(c.ToString) : bas("Shift")
+                TusaBas(klavye, "Shift") : TusaBas(klavye, c.ToString) : TusaBas(klavye, "Shift")
             Else
-                bas(c.ToString)
+                TusaBas(klavye, c.ToString)
             End If
         Next
     End Sub
@@ -57,11 +65,11 @@ Public Class PosTests
                     klavye.Show()
                     TuslaraBas(klavye.MyKeyboard1, "Ağ1.")
                     Assert.Equal("Ağ1.", klavye.MyKeyboard1.TextBox1.Text)
-                    klavye.MyKeyboard1.Controls.OfType(Of Button).First(Function(b) b.Text = "←").PerformClick()
+                    TusaBas(klavye.MyKeyboard1, "←")
                     Assert.Equal("Ağ1", klavye.MyKeyboard1.TextBox1.Text)
                     klavye.MyKeyboard1.SifreYaziliyor = True
                     Assert.Equal("*"c, klavye.MyKeyboard1.TextBox1.PasswordChar)
-                    klavye.MyKeyboard1.Controls.OfType(Of Button).First(Function(b) b.Text = "Enter").PerformClick()
+                    TusaBas(klavye.MyKeyboard1, "Enter")
                     Assert.Equal(DialogResult.OK, klavye.DialogResult)
                 End Using
 
@@ -70,8 +78,8 @@ Public Class PosTests
                     mesajlar.FormGelince("EKRANKLAVYESI", Sub(f)
                                                               Dim k As EKRANKLAVYESI = CType(f, EKRANKLAVYESI)
                                                               maskeli = k.MyKeyboard1.SifreYaziliyor
-                                                              TuslaraBas(k.MyKeyboard1, If(maskeli, "Kasa.1", "kasa"))
-                                                              k.MyKeyboard1.Controls.OfType(Of Button).First(Function(b) b.Text = "Enter").PerformClick()
+                                                              TuslaraBas(k.MyKeyboard1, If(maskeli, "Kasa.1ş+", "kasa"))
+                                                              TusaBas(k.MyKeyboard1, "Enter")
                                                           End Sub)
                     Olay(frm, "MyTextBox1_GotFocus")
                     frm.btKeyBoard.PerformClick()
@@ -79,7 +87,7 @@ Public Class PosTests
                     Assert.False(maskeli)
                     Olay(frm, "MyTextBox2_GotFocus")
                     frm.btKeyBoard.PerformClick()
-                    Assert.Equal("Kasa.1", frm.MyTextBox2.Text)
+                    Assert.Equal("Kasa.1ş+", frm.MyTextBox2.Text)
                     Assert.True(maskeli)
 
                     Using sifre As New SIFREDEGISTIR("Türkçe")
@@ -87,7 +95,7 @@ Public Class PosTests
                         Assert.True(sifre.Button1.Visible)
                         Olay(sifre, "TextBox1_GotFocus")
                         sifre.Button1.PerformClick()
-                        Assert.Equal("Kasa.1", sifre.txtYeniSifre.Text)
+                        Assert.Equal("Kasa.1ş+", sifre.txtYeniSifre.Text)
                     End Using
                 End Using
             End Sub)
