@@ -135,6 +135,8 @@ Partial Public Class LOGIN
                 PictureBoxSirketFiltrele.Image = My.Resources.funnel
 
                 ComboBoxEditSirket.Items.Clear()
+                AktifSirketId = 0
+                AktifSirketSubeKodu = ""
                 For Each dr As DataRow In dsLogin.Tables("Sirket").Rows
                     ' Company names that appear in several rows are listed once.
                     If Not ComboBoxEditSirket.Items.Contains(CStr(dr("ad"))) Then
@@ -146,6 +148,8 @@ Partial Public Class LOGIN
                 PictureBoxSirketFiltrele.Image = My.Resources.funnel_delete1
 
                 ComboBoxEditSirket.Items.Clear()
+                AktifSirketId = 0
+                AktifSirketSubeKodu = ""
                 ' Rows whose kapanistarihi equals 1.1.1900 are the ones listed as active.
                 For Each dr As DataRow In dsLogin.Tables("Sirket").Select("kapanistarihi='1.1.1900'")
                     If Not ComboBoxEditSirket.Items.Contains(CStr(dr("ad"))) Then

@@ -88,8 +88,8 @@ Public Class ModulTests
                     frm.SimpleButtonGiris.PerformClick()
                     Assert.Contains("STOK modülünü kullanma izniniz yok", mesajlar.Son)
                     frm.ComboBoxEditModul.SelectedItem = "MUHASEBE"
-                    AktifSirketId = 0
-                    frm.ComboBoxEditSirket.SelectedIndex = -1
+                    frm.ComboBoxEditSirket.SelectedItem = "Şube Ltd."
+                    Olay(frm, "PictureBoxSirketFiltrele_Click")
                     frm.SimpleButtonGiris.PerformClick()
                     Assert.Contains("Şirket belirtmeden", mesajlar.Son)
                     frm.ComboBoxEditSirket.SelectedIndex = 0
