@@ -85,6 +85,7 @@ Public Class IKIADIMDADOGRULA
             ' At zero the timer is left stopped, and only a successful resend restarts it.
             If remainingTime <= New TimeSpan(0, 0, 0) Then
                 txtCode.Enabled = False
+                btnDogrula.Enabled = False
                 MsgBox(remainingTimeWarning)
             Else
                 Timer1.Enabled = True

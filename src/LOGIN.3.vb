@@ -11,9 +11,10 @@ Partial Public Class LOGIN
             Dim xml_Dosya As String = MODULE_GIRIS.Ayarlar.MerkezSunucu & "/Velvoro/VelvoroVersiyon.xml"
             Dim istek As WebRequest = WebRequest.Create(xml_Dosya)
             istek.Credentials = MODULE_GIRIS.LogonCredentials
-            Dim okuyucu As New XmlTextReader(istek.GetResponse().GetResponseStream())
-            okuyucu.DtdProcessing = DtdProcessing.Prohibit
-            DSVResim.ReadXml(okuyucu)
+            Using okuyucu As New XmlTextReader(istek.GetResponse().GetResponseStream())
+                okuyucu.DtdProcessing = DtdProcessing.Prohibit
+                DSVResim.ReadXml(okuyucu)
+            End Using
 
             Dim DRListe As DataRow() = DSVResim.Tables("VersiyonBilgileri").Select("Dosyaadi='AlriTro.exe'")
             If DRListe.GetUpperBound(0) >= 0 Then
@@ -162,6 +163,7 @@ Partial Public Class LOGIN
                     chkGeciciDosyalariSil.Text = "Supprimer les fichiers temporaires"
                     chkFormAyarlariniSil.Text = "Supprimer les paramètres visuels"
                     chkSistemTanimDosyalariniSil.Text = "Mise à jour de fichiers de définition de système"
+                    chkTestEnvironment.Text = "Connexion à l'environnement de test"
 
                     lblModul.Text = "Module"
                     lblSirket.Text = "Entreprise"
@@ -187,6 +189,7 @@ Partial Public Class LOGIN
                     chkGeciciDosyalariSil.Text = "Delete Temporary Files"
                     chkFormAyarlariniSil.Text = "Delete Visual Settings"
                     chkSistemTanimDosyalariniSil.Text = "Syncronize System Definition Files"
+                    chkTestEnvironment.Text = "Login Test Environment"
 
                     lblModul.Text = "Module"
                     lblSirket.Text = "Company"

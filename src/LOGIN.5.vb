@@ -96,6 +96,7 @@ Partial Public Class LOGIN
                                            " days after your account is created. Please contact your department manager.")
                             End Select
                             Application.Exit()
+                            Exit Sub
                         Else
                             Select Case Ayarlar.Dil
                                 Case "Türkçe"
@@ -286,6 +287,7 @@ Partial Public Class LOGIN
                                    vbCrLf & "Error: " & ex2.Message, MsgBoxStyle.Critical, "Warning")
                     End Select
                     Application.Exit()
+                    Exit Sub
                 End Try
                 If fileReader = MD5le(AktifUser & GetDriveSerialNumber() & AktifUserPassword) Then
                     Dim MesajBaslik = ""

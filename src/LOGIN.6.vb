@@ -136,7 +136,7 @@ Partial Public Class LOGIN
         ComboBoxEditYil.SelectedIndex = -1
         Try
             AktifSirketSubeKodu = ComboBoxEditSirket.SelectedItem
-            Dim rSirket = dsLogin.Tables("Sirket").Select("ad='" & AktifSirketSubeKodu & "'")
+            Dim rSirket = dsLogin.Tables("Sirket").Select("ad='" & AktifSirketSubeKodu?.Replace("'", "''") & "'")
             If rSirket.Length > 0 Then
                 AktifSirketId = rSirket(0)("id")
                 ' Years are sorted descending, so index 0 is the newest year.
@@ -289,11 +289,14 @@ Partial Public Class LOGIN
         End If
 
         If chkSistemTanimDosyalariniSil.Checked Then
-            If Directory.Exists(AppStartUpPath & "\SistemTanimDosyalari") Then
-                ' This is outside any try, so a failure while deleting here ends the click with an
-                ' exception.
-                My.Computer.FileSystem.DeleteDirectory(AppStartUpPath & "\SistemTanimDosyalari", FileIO.DeleteDirectoryOption.DeleteAllContents)
-            End If
+            Try
+                If Directory.Exists(AppStartUpPath & "\SistemTanimDosyalari") Then
+                    ' As above, a file that cannot be deleted silently leaves the rest.
+                    My.Computer.FileSystem.DeleteDirectory(AppStartUpPath & "\SistemTanimDosyalari", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                End If
+            Catch
+
+            End Try
         End If
 
         'Property ları set ediyoruz. Diğer formlardan kullanacağız.

@@ -100,6 +100,7 @@ Partial Public Class LOGIN
                 Dim pProcess() As Process = Process.GetProcessesByName(Path.GetFileNameWithoutExtension(gevezeExe))
                 For Each process As Process In pProcess
                     process.Kill()
+                    process.WaitForExit()
                 Next
             End If
 

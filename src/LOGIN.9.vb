@@ -101,6 +101,7 @@ Partial Public Class LOGIN
             Dim reader As New System.IO.StreamReader(responseStream, System.Text.Encoding.UTF8)
             ' The page body is read in full but not inspected.
             Dim source As String = reader.ReadToEnd()
+            response.Close()
             Select Case Ayarlar.Dil
                 Case "Türkçe"
                     BackgroundWorkerTestServer.ReportProgress(1, "İnternet Çıkışı Çalışıyor.")
@@ -216,6 +217,7 @@ Partial Public Class LOGIN
 
                 Dim reader As New System.IO.StreamReader(responseStream, System.Text.Encoding.UTF8)
                 Dim source As String = reader.ReadToEnd()
+                response.Close()
                 Select Case Ayarlar.Dil
                     Case "Türkçe"
                         BackgroundWorkerTestServer.ReportProgress(1, "Sunucu IIS Test Sonucu Başarılı.")
@@ -329,7 +331,7 @@ Partial Public Class LOGIN
                 Case "Arabic"
                     BackgroundWorkerTestServer.ReportProgress(1, "SQL Server Is Being Tested.")
             End Select
-            Dim tmp As New xmlServisYonetim.Velvoro
+            tmpServ = New xmlServisYonetim.Velvoro
             With tmpServ
                 .Credentials = LogonCredentials
                 .Url = WebServers(I) & defaultServisUrl1

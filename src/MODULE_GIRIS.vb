@@ -201,7 +201,7 @@ Module MODULE_GIRIS
                     If dcKolon.DataType Is GetType(DateTime) Then
                         For Each drNewData As DataRow In dtNewData.Rows
                             If Not IsDBNull(drNewData(dcKolon)) Then
-                                drNewData("æ" & dcKolon.ColumnName) = CDate(drNewData(dcKolon.ColumnName)).ToString("dd/MM/yyyy")
+                                drNewData("æ" & dcKolon.ColumnName) = CDate(drNewData(dcKolon.ColumnName)).ToString("dd/MM/yyyy/HH/mm/ss")
                             End If
                         Next
                     End If
@@ -232,7 +232,7 @@ Module MODULE_GIRIS
                 If dcKolon.DataType Is GetType(DateTime) Then
                     For Each drData As DataRow In dtNewData.Rows
                         If Not IsDBNull(drData(dcKolon)) Then
-                            drData("æ" & dcKolon.ColumnName) = CDate(drData(dcKolon.ColumnName)).ToString("dd/MM/yyyy")
+                            drData("æ" & dcKolon.ColumnName) = CDate(drData(dcKolon.ColumnName)).ToString("dd/MM/yyyy/HH/mm/ss")
                         End If
                     Next
                 End If
@@ -510,8 +510,7 @@ Module MODULE_GIRIS
             outdsm = New IO.MemoryStream(outDeflate)
             outdsm.Seek(0L, IO.SeekOrigin.Begin)
             outDs.RemotingFormat = SerializationFormat.Binary
-            Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            outDs = CType(bf.Deserialize(outdsm, Nothing), DataSet)
+            outDs.ReadXml(outdsm)
             Return outDs
         Catch ex As Exception
             Throw New Exception("Sıkıştırılmış bilgi açılamadı. " & ex.ToString)

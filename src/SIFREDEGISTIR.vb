@@ -135,7 +135,7 @@ Public Class SIFREDEGISTIR
                 TabControl1.SelectedTab = TabPage2
                 txtBirimi.Focus()
                 Exit Sub
-            ElseIf txtEposta.Text = "" Or Not System.Text.RegularExpressions.Regex.IsMatch(txtEposta.Text, "^(?(" & Chr(34) & ")(" & Chr(34) & ".+?(?<!\\)" & Chr(34) & "@)|(([0-9a-z]((\.(?!\.))|[-!#\$%&'\*\+/=\?\^`\{\}\|~\w])*)(?<=[0-9a-z])@))(?(\[)(\[(\d{1,3}\.){3}\d{1,3}\])|(([0-9a-z][-\w]*[0-9a-z]*\.)+[a-z0-9][\-a-z0-9]{0,22}[a-z0-9]))$") Then
+            ElseIf txtEposta.Text = "" Or Not System.Text.RegularExpressions.Regex.IsMatch(txtEposta.Text, "^(?(" & Chr(34) & ")(" & Chr(34) & ".+?(?<!\\)" & Chr(34) & "@)|(([0-9a-z]((\.(?!\.))|[-!#\$%&'\*\+/=\?\^`\{\}\|~\w])*)(?<=[0-9a-z])@))(?(\[)(\[(\d{1,3}\.){3}\d{1,3}\])|(([0-9a-z][-\w]*[0-9a-z]*\.)+[a-z0-9][\-a-z0-9]{0,22}[a-z0-9]))$", System.Text.RegularExpressions.RegexOptions.IgnoreCase) Then
                 If dil <> "Türkçe" Then
                     MsgBox("Please enter an acceptable e-mail address!", MsgBoxStyle.Exclamation, "Warning")
                 Else

@@ -105,7 +105,7 @@ Public Class VelvoroAyarlar
         Return (Not Giris?.LogoRenk = "") OrElse (Not Giris?.MesajRenk = "") OrElse (Not Giris?.Modul = "") OrElse (Not Giris?.Sirket = "") OrElse (Not Giris?.Yil = 0)
     End Function
     Public Function ShouldSerializeLocalSql() As Boolean
-        Return (Not LocalSql?.Adres = "") OrElse Not (LocalSql?.UserName = "") OrElse Not (LocalSql?.Password = "")
+        Return (Not LocalSql?.Adres = "") OrElse Not (LocalSql?.UserName = "") OrElse Not (LocalSql?.Password = "") OrElse Not (LocalSql?.Credentials = "")
     End Function
 
 

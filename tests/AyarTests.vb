@@ -71,6 +71,13 @@ Public Class AyarTests
                     Assert.Equal("Gizli.123", frm.TextEditSqlPassword.Text)
                     Assert.Equal("http://127.0.0.1:7002", frm.ComboBoxEditServer2.SelectedItem)
                 End Using
+                ' Adresi yazılmamış yerel SQL kullanıcısı ve parolası da saklanır.
+                AyarYaz("<VelvoroAyarlar><Dil>Türkçe</Dil><LocalSql><Credentials>" & sifreleme3DES.Sifrele("sa~Gizli.123", "Şifre") & "</Credentials></LocalSql></VelvoroAyarlar>")
+                Using frm As New LOGIN
+                    frm.Show()
+                    Bekle(Function() False, 1)
+                End Using
+                Assert.Contains("<Credentials>", Kayitli())
             End Sub)
     End Sub
 

@@ -71,6 +71,11 @@ Public Class ModulTests
                     Assert.Equal({"Merkez A.Ş.", "Şube Ltd.", "Eski Ticaret"}, frm.ComboBoxEditSirket.Items.Cast(Of String))
                     frm.ComboBoxEditSirket.SelectedItem = "Şube Ltd."
                     Assert.Equal({2026, 2025}, frm.ComboBoxEditYil.Items.Cast(Of Integer))
+                    ' Adında kesme işareti olan şirketin de yılları gelir.
+                    dsLogin.Tables("Sirket").Select("id=2")(0)("ad") = "Ali'nin Şubesi"
+                    frm.ComboBoxEditSirket.Items.Add("Ali'nin Şubesi")
+                    frm.ComboBoxEditSirket.SelectedItem = "Ali'nin Şubesi"
+                    Assert.Equal({2026, 2025}, frm.ComboBoxEditYil.Items.Cast(Of Integer))
                     frm.ComboBoxEditModul.SelectedItem = "YÖNETİM"
                     Assert.False(frm.ComboBoxEditSirket.Enabled)
                 End Using

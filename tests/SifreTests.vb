@@ -94,6 +94,13 @@ Public Class SifreTests
                             Assert.Empty(frm.ComboBoxEditModul.Items)
                         End Using
                     Next
+                    ' Süresi içinde hiç giriş yapmamış kullanıcının oturumu engellenir; program kapanır.
+                    Using mesajlar As New MesajKutusu, frm As LOGIN = GirisPenceresi(stub.Adres)
+                        GirisYap(frm, "suresi", "velvoro")
+                        Assert.Contains("oturum açmanız engellenmiştir", mesajlar.Tumu)
+                        Assert.True(frm.IsDisposed)
+                        Assert.Empty(frm.ComboBoxEditModul.Items)
+                    End Using
                 End Using
             End Sub)
     End Sub
@@ -123,12 +130,20 @@ Public Class SifreTests
                     Assert.Contains("mevcut şifrenizden farklı", dene("Eski.12345!", "Eski.12345!", "Birim", "a@b.example", "555", "12345678901"))
                     Assert.Contains("geçerli bir birim", dene("Yeni.12345!", "Yeni.12345!", "B", "a@b.example", "555", "12345678901"))
                     Assert.Contains("geçerli bir eposta", dene("Yeni.12345!", "Yeni.12345!", "Birim", "eposta", "555", "12345678901"))
+                    Assert.Contains("telefon numarası", dene("Yeni.12345!", "Yeni.12345!", "Birim", "Ali.Veli@Vendor.Example", "55", "12345678901"))
                     Assert.Contains("telefon numarası", dene("Yeni.12345!", "Yeni.12345!", "Birim", "a@b.example", "55", "12345678901"))
                     Assert.Contains("TC.kimlik", dene("Yeni.12345!", "Yeni.12345!", "Birim", "a@b.example", "555", "1234"))
                     f.yabanciuyruklu = True
                     f.dtKullanici = Nothing
                     Assert.Contains("Bilgiler kaydedilemedi", dene("Yeni.12345!", "Yeni.12345!", "Birim", "a@b.example", "555", "1234"))
                 End Using
+                ' Sunucuya giden tablonun tarihleri saatleriyle birlikte geri açılır.
+                Dim tablo As New DataTable("Kullanicilar")
+                tablo.Columns.Add("sifreyenilemetarihi", GetType(Date))
+                tablo.Rows.Add(New Date(2026, 12, 15, 13, 45, 30))
+                Dim ds As New DataSet
+                ds.Tables.Add(tablo)
+                Assert.Equal(New Date(2026, 12, 15, 13, 45, 30), TarihDuzeltStringToDate(TarihDuzeltDateToString(ds)).Tables("Kullanicilar").Rows(0)("sifreyenilemetarihi"))
             End Sub)
     End Sub
 
