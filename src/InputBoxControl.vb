@@ -1,11 +1,11 @@
 Public Class InputBoxControl
     Public dil_ As String = ""
 
-    Private Sub ButtonTamam_ItemClick(sender As Object, e As EventArgs) Handles ButtonTamam.Click
+    Private Sub ButtonTamam_Click(sender As Object, e As EventArgs) Handles ButtonTamam.Click
         Me.Close(DialogResult.OK)
     End Sub
 
-    Private Sub ButtonVazgec_ItemClick(sender As Object, e As EventArgs) Handles ButtonVazgec.Click
+    Private Sub ButtonVazgec_Click(sender As Object, e As EventArgs) Handles ButtonVazgec.Click
         Me.Close(DialogResult.Cancel)
     End Sub
 

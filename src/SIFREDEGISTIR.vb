@@ -21,12 +21,12 @@ Public Class SIFREDEGISTIR
         InitializeComponent()
         Me.dil = dil
     End Sub
-    Private Sub Kaydet_ItemClick(sender As Object, e As EventArgs) Handles ButtonKaydet.Click
+    Private Sub ButtonKaydet_Click(sender As Object, e As EventArgs) Handles ButtonKaydet.Click
         Try
-            Dim sayac1 As Integer = 0
-            Dim sayac2 As Integer = 0
-            Dim sayac3 As Integer = 0
-            Dim sayac4 As Integer = 0
+            Dim buyukHarfSayisi As Integer = 0
+            Dim kucukHarfSayisi As Integer = 0
+            Dim rakamSayisi As Integer = 0
+            Dim sembolSayisi As Integer = 0
 
             ' Trimmed values are written back so the saved text matches what is shown. Leading and
             ' trailing spaces never count toward the 9-character minimum.
@@ -63,31 +63,30 @@ Public Class SIFREDEGISTIR
                 TabControl1.SelectedTab = TabPage1
                 Exit Sub
             End If
-            ' sayac1 counts upper case, sayac2 lower case, sayac3 numeric and sayac4 any char that
-            ' is not a letter or decimal digit. "Abcdefgh1!" gives 1, 7, 1, 1. Char.IsNumber is
-            ' broader than IsLetterOrDigit, so a char like '²' counts as both a number and a
-            ' symbol.
+            ' A symbol is any char that is not a letter or decimal digit. "Abcdefgh1!" gives 1 upper,
+            ' 7 lower, 1 number and 1 symbol. Char.IsNumber is broader than IsLetterOrDigit, so a
+            ' char like '²' counts as both a number and a symbol.
             For Each i As Char In txtYeniSifre.Text
-                sayac3 = sayac3 + IIf(Char.IsNumber(i), 1, 0)
+                rakamSayisi = rakamSayisi + IIf(Char.IsNumber(i), 1, 0)
                 If Char.IsLetter(i) Then
-                    sayac1 = sayac1 + IIf(Char.IsUpper(i), 1, 0)
-                    sayac2 = sayac2 + IIf(Char.IsLower(i), 1, 0)
+                    buyukHarfSayisi = buyukHarfSayisi + IIf(Char.IsUpper(i), 1, 0)
+                    kucukHarfSayisi = kucukHarfSayisi + IIf(Char.IsLower(i), 1, 0)
                 End If
-                sayac4 = sayac4 + IIf(Char.IsLetterOrDigit(i), 0, 1)
+                sembolSayisi = sembolSayisi + IIf(Char.IsLetterOrDigit(i), 0, 1)
             Next
-            ' When both cases are missing, the message names lower case, because sayac2 is tested
-            ' first.
-            If sayac2 = 0 Or sayac1 = 0 Then
+            ' When both cases are missing, the message names lower case, because kucukHarfSayisi is
+            ' tested first.
+            If kucukHarfSayisi = 0 Or buyukHarfSayisi = 0 Then
                 If dil <> "Türkçe" Then
-                    MsgBox("You must use at least one " & IIf(sayac2 = 0, "lower", "upper") & "-case letter in your password.", MsgBoxStyle.Exclamation, "Warning")
+                    MsgBox("You must use at least one " & IIf(kucukHarfSayisi = 0, "lower", "upper") & "-case letter in your password.", MsgBoxStyle.Exclamation, "Warning")
                 Else
-                    MsgBox("Lütfen şifrenizi en az bir " & IIf(sayac2 = 0, "küçük", "büyük") & " harf olacak şekilde giriniz.", MsgBoxStyle.Exclamation, "Dikkat")
+                    MsgBox("Lütfen şifrenizi en az bir " & IIf(kucukHarfSayisi = 0, "küçük", "büyük") & " harf olacak şekilde giriniz.", MsgBoxStyle.Exclamation, "Dikkat")
                 End If
                 txtYeniSifre.Enabled = True
                 txtYeniSifre2.Enabled = True
                 TabControl1.SelectedTab = TabPage1
                 Exit Sub
-            ElseIf sayac3 = 0 Then
+            ElseIf rakamSayisi = 0 Then
                 If dil <> "Türkçe" Then
                     MsgBox("You must use at least a number character in your password.", MsgBoxStyle.Exclamation, "Warning")
                 Else
@@ -97,7 +96,7 @@ Public Class SIFREDEGISTIR
                 txtYeniSifre2.Enabled = True
                 TabControl1.SelectedTab = TabPage1
                 Exit Sub
-            ElseIf sayac4 = 0 Then
+            ElseIf sembolSayisi = 0 Then
                 If dil <> "Türkçe" Then
                     MsgBox("You must use at least a symbol character in your password.", MsgBoxStyle.Exclamation, "Warning")
                 Else
@@ -168,7 +167,7 @@ Public Class SIFREDEGISTIR
                 Try
                     Dim cevap As String = ""
                     xmlUser.Credentials = LogonCredentials
-                    xmlUser.Url = Ayarlar.MerkezSunucu & defaultServisUrl1
+                    xmlUser.Url = Ayarlar.MerkezSunucu & merkezServisUrl
                     ' Sends the credentials with the first request.
                     xmlUser.PreAuthenticate = True
 
@@ -197,18 +196,18 @@ Public Class SIFREDEGISTIR
 
 
                     ' Any language not listed falls back to "tr".
-                    Dim dil2 As String = "tr"
+                    Dim dilKodu As String = "tr"
                     Select Case dil
                         Case "Türkçe"
-                            dil2 = "tr"
+                            dilKodu = "tr"
                         Case "English"
-                            dil2 = "en"
+                            dilKodu = "en"
                         Case "Français"
-                            dil2 = "fr"
+                            dilKodu = "fr"
                         Case "Arabic"
-                            dil2 = "ar"
+                            dilKodu = "ar"
                     End Select
-                    cevap = xmlUser.ff_kullaniciSifreDegistirBilgileriGuncelle(TarihDuzeltDateToString(ds), "YOUR_SERVICE_PASSWORD", Today.Year, dil2)
+                    cevap = xmlUser.ff_kullaniciSifreDegistirBilgileriGuncelle(TarihDuzeltDateToString(ds), "YOUR_SERVICE_PASSWORD", Today.Year, dilKodu)
 
                     ' Only the reply "1" counts as success. Any other reply text is appended to
                     ' the error message.
@@ -360,38 +359,38 @@ Public Class SIFREDEGISTIR
     ''' <summary>
     ''' The numbers set by these handlers must match the branches in Button1_Click.
     ''' </summary>
-    Private Sub TextBox1_GotFocus(sender As Object, e As EventArgs) Handles txtYeniSifre.GotFocus
+    Private Sub txtYeniSifre_GotFocus(sender As Object, e As EventArgs) Handles txtYeniSifre.GotFocus
         hangiTextBoxdayim = 1
     End Sub
 
-    Private Sub TextBox2_GotFocus(sender As Object, e As EventArgs) Handles txtYeniSifre2.GotFocus
+    Private Sub txtYeniSifre2_GotFocus(sender As Object, e As EventArgs) Handles txtYeniSifre2.GotFocus
         hangiTextBoxdayim = 2
     End Sub
-    Private Sub TextBox4_GotFocus(sender As Object, e As EventArgs) Handles txtKullaniciAdi.GotFocus
+    Private Sub txtKullaniciAdi_GotFocus(sender As Object, e As EventArgs) Handles txtKullaniciAdi.GotFocus
         hangiTextBoxdayim = 3
     End Sub
 
-    Private Sub TextBox5_GotFocus(sender As Object, e As EventArgs) Handles txtAdSoyad.GotFocus
+    Private Sub txtAdSoyad_GotFocus(sender As Object, e As EventArgs) Handles txtAdSoyad.GotFocus
         hangiTextBoxdayim = 4
     End Sub
 
-    Private Sub TextBox6_GotFocus(sender As Object, e As EventArgs) Handles txtBirimi.GotFocus
+    Private Sub txtBirimi_GotFocus(sender As Object, e As EventArgs) Handles txtBirimi.GotFocus
         hangiTextBoxdayim = 5
     End Sub
 
-    Private Sub TextBox7_GotFocus(sender As Object, e As EventArgs) Handles txtEposta.GotFocus
+    Private Sub txtEposta_GotFocus(sender As Object, e As EventArgs) Handles txtEposta.GotFocus
         hangiTextBoxdayim = 6
     End Sub
 
-    Private Sub TextBox8_GotFocus(sender As Object, e As EventArgs) Handles txtTelefon.GotFocus
+    Private Sub txtTelefon_GotFocus(sender As Object, e As EventArgs) Handles txtTelefon.GotFocus
         hangiTextBoxdayim = 7
     End Sub
 
-    Private Sub TextBox9_GotFocus(sender As Object, e As EventArgs) Handles txtFaks.GotFocus
+    Private Sub txtFaks_GotFocus(sender As Object, e As EventArgs) Handles txtFaks.GotFocus
         hangiTextBoxdayim = 8
     End Sub
 
-    Private Sub TextBox10_GotFocus(sender As Object, e As EventArgs) Handles txtMernis.GotFocus
+    Private Sub txtMernis_GotFocus(sender As Object, e As EventArgs) Handles txtMernis.GotFocus
         hangiTextBoxdayim = 9
     End Sub
 

@@ -93,7 +93,7 @@ Public Class PosTests
                     Using sifre As New SIFREDEGISTIR("Türkçe")
                         sifre.Show()
                         Assert.True(sifre.Button1.Visible)
-                        Olay(sifre, "TextBox1_GotFocus")
+                        Olay(sifre, "txtYeniSifre_GotFocus")
                         sifre.Button1.PerformClick()
                         Assert.Equal("Kasa.1ş+", sifre.txtYeniSifre.Text)
                     End Using
