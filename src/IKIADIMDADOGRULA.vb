@@ -153,7 +153,7 @@ Public Class IKIADIMDADOGRULA
 
             Dim dbClient = New xmlServisYonetim.Velvoro()
             dbClient.Credentials = LogonCredentials
-            dbClient.Url = (Ayarlar.MerkezSunucu & defaultServisUrl1)
+            dbClient.Url = (Ayarlar.MerkezSunucu & merkezServisUrl)
             dbClient.PreAuthenticate = True
             dbClient.EnableDecompression = True
             ' Int32.MaxValue milliseconds is about 24.8 days, so the call never times out in
@@ -208,7 +208,7 @@ Public Class IKIADIMDADOGRULA
 
             Dim dbClient = New xmlServisYonetim.Velvoro()
             dbClient.Credentials = LogonCredentials
-            dbClient.Url = (Ayarlar.MerkezSunucu & defaultServisUrl1)
+            dbClient.Url = (Ayarlar.MerkezSunucu & merkezServisUrl)
             dbClient.PreAuthenticate = True
             dbClient.EnableDecompression = True
             dbClient.Timeout = Int32.MaxValue

@@ -3,19 +3,6 @@ Imports System.IO
 Partial Public Class LOGIN
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Bu modülü kullanan class programı başlatmak isterse true, sadece update uygulatmak istiyor ise false döner. 
-    ''' </summary>
-    ''' <remarks></remarks>
-    Private Class Baslat
-        Private programiBaslat As Boolean
-        Public Shared Widening Operator CType(b As Boolean) As Baslat
-            Return New Baslat With {.programiBaslat = b}
-        End Operator
-        Public Shared Narrowing Operator CType(b As Baslat) As Boolean
-            Return b.programiBaslat
-        End Operator
-    End Class
     Private Sub BackgroundWorkerTestServer_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerTestServer.ProgressChanged
         ' Reports without UserState add nothing. Moving the caret to the end keeps the newest line
         ' visible.
@@ -39,14 +26,14 @@ Partial Public Class LOGIN
         ' If MerkezSunucu is Nothing, the null-conditional yields Nothing, which If treats as
         ' False, so the "/Velvoro" path is used.
         If Ayarlar.MerkezSunucu?.Contains("localhost") Then
-            defaultServisUrl1 = "/VelvoroYonetim.asmx"
+            merkezServisUrl = "/VelvoroYonetim.asmx"
         Else
-            defaultServisUrl1 = "/Velvoro/VelvoroYonetim.asmx"
+            merkezServisUrl = "/Velvoro/VelvoroYonetim.asmx"
         End If
         If Ayarlar.YerelSunucu?.Contains("localhost") Then
-            defaultServisUrl2 = "/VelvoroYonetim.asmx"
+            yerelServisUrl = "/VelvoroYonetim.asmx"
         Else
-            defaultServisUrl2 = "/Velvoro/VelvoroYonetim.asmx"
+            yerelServisUrl = "/Velvoro/VelvoroYonetim.asmx"
         End If
     End Sub
     Private Function ProcessCalisiyor(processName As String) As Boolean
@@ -80,7 +67,7 @@ Partial Public Class LOGIN
             Return ComponentsPath
         End If
     End Function
-    Private Sub chkTestEnvironemt_CheckedChanged(sender As Object, e As EventArgs) Handles chkTestEnvironment.CheckedChanged
+    Private Sub chkTestEnvironment_CheckedChanged(sender As Object, e As EventArgs) Handles chkTestEnvironment.CheckedChanged
         If chkTestEnvironment.Checked Then
             Dim dr = MsgBox(testEnvWarning, vbYesNo)
             If dr = vbYes Then
@@ -105,8 +92,8 @@ Partial Public Class LOGIN
         If chkTestEnvironment.Checked Then
             ' The path changes before Kaydet so the test settings go to the Velvoro_Test folder.
             AppStartUpPath = Path.Combine(Application.StartupPath, "Velvoro_Test")
-            If Not IO.Directory.Exists(GeciciPath.TrimEnd(CType("\", Char))) Then
-                IO.Directory.CreateDirectory(GeciciPath.TrimEnd(CType("\", Char)))
+            If Not IO.Directory.Exists(GeciciPath.TrimEnd("\"c)) Then
+                IO.Directory.CreateDirectory(GeciciPath.TrimEnd("\"c))
             End If
             'create settings
             Dim yeniAyarlar = New VelvoroAyarlar(True)

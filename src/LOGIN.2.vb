@@ -9,7 +9,11 @@ Partial Public Class LOGIN
     Dim mevcutVersiyon As String = ""
     Dim sunucudakiVersiyon As String = ""
     Dim sunucudakiGevezeVersiyon As String = ""
-    Dim programiBaslat As Baslat = False
+    ''' <summary>
+    ''' Bu modülü kullanan class programı başlatmak isterse true, sadece update uygulatmak istiyor ise false döner. 
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim programiBaslat As Boolean = False
 
     Dim ekranaAliniyor As Boolean = True
 
@@ -97,7 +101,7 @@ Partial Public Class LOGIN
             ComboBoxEditGorunum.Items.Clear()
 
 
-            ComboBoxEditGorunum.Items.AddRange(skins2)
+            ComboBoxEditGorunum.Items.AddRange(skinsTurkce)
             ' If the saved language is not in the list, the selection stays at -1 and the fallback
             ' below picks the first entry.
             ComboBoxEditDil.SelectedItem = Ayarlar.Dil
@@ -106,7 +110,7 @@ Partial Public Class LOGIN
             If ComboBoxEditDil.SelectedIndex = -1 Then ComboBoxEditDil.SelectedIndex = 0
             ' If the saved theme is not among the skins, IndexOf returns -1, which leaves the
             ' theme combo with nothing selected.
-            ComboBoxEditGorunum.SelectedIndex = Array.IndexOf(skins2, Ayarlar.Gorunum)
+            ComboBoxEditGorunum.SelectedIndex = Array.IndexOf(skinsTurkce, Ayarlar.Gorunum)
 
             ' The empty first entry allows no server to be selected.
             ComboBoxEditServer1.Items.Add("")
@@ -167,10 +171,10 @@ Partial Public Class LOGIN
         End Try
     End Sub
 
-    Private ozelgirisSayac5 As Boolean = False
-    Private ozelgirisSayac6 As Boolean = False
-    Private ozelgirisSayac7 As Boolean = False
-    Private ozelgirisSayac8 As Boolean = False
+    Private ozelGirisF5 As Boolean = False
+    Private ozelGirisF6 As Boolean = False
+    Private ozelGirisF7 As Boolean = False
+    Private ozelGirisF8 As Boolean = False
 
     Dim yerelSunucuyaGiris As Boolean = False
     Dim dilDegisiyor As Boolean = False
@@ -189,13 +193,13 @@ Partial Public Class LOGIN
                 ' The four flags latch and are never reset here. Shift+F5, Shift+F6, Ctrl+F7 and
                 ' Ctrl+F8 can therefore be pressed in any order, at any time, to enable the
                 ' special access.
-                If e.Shift Then ozelgirisSayac5 = True
+                If e.Shift Then ozelGirisF5 = True
             Case Windows.Forms.Keys.F6
-                If e.Shift Then ozelgirisSayac6 = True
+                If e.Shift Then ozelGirisF6 = True
             Case Windows.Forms.Keys.F7
-                If e.Control Then ozelgirisSayac7 = True
+                If e.Control Then ozelGirisF7 = True
             Case Windows.Forms.Keys.F8
-                If e.Control Then ozelgirisSayac8 = True
+                If e.Control Then ozelGirisF8 = True
             Case Windows.Forms.Keys.A
                 If e.Control Then ButtonSecenekler_Click(Nothing, Nothing)
             Case Windows.Forms.Keys.Y
@@ -219,7 +223,7 @@ Partial Public Class LOGIN
                 HideGroupBoxControls(Nothing, Nothing)
         End Select
 
-        If ozelgirisSayac5 And ozelgirisSayac6 And ozelgirisSayac7 And ozelgirisSayac8 Then
+        If ozelGirisF5 And ozelGirisF6 And ozelGirisF7 And ozelGirisF8 Then
             OzelGiris = True
             PictureBoxHiddenUser.Visible = True
         End If

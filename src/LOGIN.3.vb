@@ -6,17 +6,17 @@ Partial Public Class LOGIN
 
 #Region "Enter Güncelleme Mesajı"
     Private Sub BackgroundWorkerMesajKontrol_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerMesajKontrol.DoWork
-        Dim DSVResim As New DataSet
+        Dim DSVersiyon As New DataSet
         Try
             Dim xml_Dosya As String = MODULE_GIRIS.Ayarlar.MerkezSunucu & "/Velvoro/VelvoroVersiyon.xml"
             Dim istek As WebRequest = WebRequest.Create(xml_Dosya)
             istek.Credentials = MODULE_GIRIS.LogonCredentials
             Using okuyucu As New XmlTextReader(istek.GetResponse().GetResponseStream())
                 okuyucu.DtdProcessing = DtdProcessing.Prohibit
-                DSVResim.ReadXml(okuyucu)
+                DSVersiyon.ReadXml(okuyucu)
             End Using
 
-            Dim DRListe As DataRow() = DSVResim.Tables("VersiyonBilgileri").Select("Dosyaadi='AlriTro.exe'")
+            Dim DRListe As DataRow() = DSVersiyon.Tables("VersiyonBilgileri").Select("Dosyaadi='AlriTro.exe'")
             If DRListe.GetUpperBound(0) >= 0 Then
                 mesaj = CType(DRListe(0)("Uyari"), String).Trim()
                 MODULE_GIRIS.Ayarlar.Giris.LogoRenk = DRListe(0)("LogoRenk").ToString().Trim()
@@ -35,7 +35,7 @@ Partial Public Class LOGIN
                     mesaj = "There is a problem when control the connection to the main server. We recommend that you test your connection and checking your connection settings."
             End Select
         Finally
-            DSVResim.Dispose()
+            DSVersiyon.Dispose()
         End Try
     End Sub
 
@@ -75,7 +75,7 @@ Partial Public Class LOGIN
         If Not dilDegisiyor Then
             Try
                 Dim tercihEdilenGorunumIndex As Integer = ComboBoxEditGorunum.SelectedIndex
-                MODULE_GIRIS.Ayarlar.Gorunum = MODULE_GIRIS.skins2(tercihEdilenGorunumIndex)
+                MODULE_GIRIS.Ayarlar.Gorunum = MODULE_GIRIS.skinsTurkce(tercihEdilenGorunumIndex)
                 MODULE_GIRIS.Ayarlar.Kaydet()
             Catch
             End Try
@@ -97,7 +97,7 @@ Partial Public Class LOGIN
                 Case "Türkçe"
                     Call SetAktifCultureInfo("tr-TR")
                     Me.Text = "Velvoro Giriş v" & AppVersion
-                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skins2)
+                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skinsTurkce)
                     PictureBoxSirketFiltrele.Tag = "Tüm Şirketleri Göster"
 
                     lblGorunum.Text = "Görünüm"
@@ -123,7 +123,7 @@ Partial Public Class LOGIN
                 Case "English"
                     Call SetAktifCultureInfo("en-US")
                     Me.Text = "Velvoro Login v" & AppVersion
-                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skins1)
+                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skinsIngilizce)
                     PictureBoxSirketFiltrele.Tag = "Show All Companies"
 
                     lblGorunum.Text = "Skin"
@@ -149,7 +149,7 @@ Partial Public Class LOGIN
                 Case "Français"
                     Call SetAktifCultureInfo("fr-FR")
                     Me.Text = "Velvoro Connexion v" & AppVersion
-                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skins1)
+                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skinsIngilizce)
                     PictureBoxSirketFiltrele.Tag = "Montrer Toutes les Sociétés"
 
                     lblGorunum.Text = "La Peau"
@@ -175,7 +175,7 @@ Partial Public Class LOGIN
                 Case "Arabic"
                     Call SetAktifCultureInfo("ar-SA")
                     Me.Text = "Velvoro Login v" & AppVersion
-                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skins1)
+                    ComboBoxEditGorunum.Items.AddRange(MODULE_GIRIS.skinsIngilizce)
                     PictureBoxSirketFiltrele.Tag = "Show All Companies"
 
                     lblGorunum.Text = "Skin"

@@ -141,7 +141,7 @@ CIKISYAP:
             dsLogin = New DataSet
             Dim alinanBilgiler As Byte()
             interf_servis.Credentials = LogonCredentials
-            interf_servis.Url = Ayarlar.MerkezSunucu & defaultServisUrl1
+            interf_servis.Url = Ayarlar.MerkezSunucu & merkezServisUrl
 
             interf_servis.PreAuthenticate = True
 
@@ -190,7 +190,7 @@ CIKISYAP:
                 Try
                     ' Set before the call, so it stays True even when the local attempt fails.
                     yerelSunucuyaGiris = True
-                    interf_servis.Url = Ayarlar.YerelSunucu & defaultServisUrl2
+                    interf_servis.Url = Ayarlar.YerelSunucu & yerelServisUrl
                     Dim alinanBilgiler As Byte()
                     ' Reuses the same proxy and credentials, changing only the URL.
                     alinanBilgiler = interf_servis.ff_girisKontrol(AktifUser, AktifUserPassword, "", Today.Year, Locale.TwoLetterISOLanguageName)

@@ -36,9 +36,9 @@ Partial Public Class LOGIN
 
         ' A Static local lasts for the life of this form instance, so "Finansman" is removed and
         ' handled only on the first call.
-        Static mal As Boolean = True
-        If mal = True Then
-            mal = False
+        Static ilkCagri As Boolean = True
+        If ilkCagri = True Then
+            ilkCagri = False
             If OzelGiris = False And ComboBoxEditModul.Items.Contains("Finansman") Then
                 ComboBoxEditModul.Items.Remove("Finansman")
             End If
@@ -124,7 +124,7 @@ Partial Public Class LOGIN
         TextEditUser.SelectAll()
     End Sub
 
-    Private Sub TextEdit12_Leave(sender As Object, e As EventArgs) Handles TextEditPassword.Leave, TextEditUser.Leave
+    Private Sub TextEditUserPassword_Leave(sender As Object, e As EventArgs) Handles TextEditPassword.Leave, TextEditUser.Leave
         ' The error is cleared only when the field is not blank.
         If sender.Text.Trim <> "" Then
             DxErrorProvider1.SetError(sender, "")
@@ -162,7 +162,7 @@ Partial Public Class LOGIN
         End Try
     End Sub
 
-    Private Sub TextEditSql_EditValueChanged(sender As Object, e As EventArgs) Handles TextEditSqlPassword.TextChanged, TextEditSqlUser.TextChanged, TextEditSqlServer.TextChanged
+    Private Sub TextEditSql_TextChanged(sender As Object, e As EventArgs) Handles TextEditSqlPassword.TextChanged, TextEditSqlUser.TextChanged, TextEditSqlServer.TextChanged
         ' ekranaAliniyor suppresses saving while the fields are being filled by code.
         If Not ekranaAliniyor Then
             SunucuDurumunuKaydet()

@@ -108,7 +108,7 @@ Partial Public Class LOGIN
                 Using servis As New Velvoro
                     With servis
                         .Credentials = LogonCredentials
-                        .Url = Ayarlar.MerkezSunucu & defaultServisUrl1
+                        .Url = Ayarlar.MerkezSunucu & merkezServisUrl
                         .PreAuthenticate = True
                         .EnableDecompression = True
                         .Timeout = Integer.MaxValue
@@ -378,9 +378,7 @@ Partial Public Class LOGIN
                 End If
 
                 If File.Exists(exeProgram) Then
-                    SyncLock programiBaslat
-                        Process.Start(exeProgram, argString)
-                    End SyncLock
+                    Process.Start(exeProgram, argString)
                 Else
                     Select Case Ayarlar.Dil
                         Case "Türkçe"
@@ -442,8 +440,8 @@ Partial Public Class LOGIN
                 For Each dr As DataRow In dsLogin.Tables("Sirket").Rows
 
                     If CDate(dr("kapanistarihi")).Day = 1 And CDate(dr("kapanistarihi")).Month = 1 And CDate(dr("kapanistarihi")).Year = 1900 Then
-                        If Not ComboBoxEditSirket.Items.Contains(CStr(dr("ad").ToString)) Then
-                            ComboBoxEditSirket.Items.Add(CStr(dr("ad").ToString))
+                        If Not ComboBoxEditSirket.Items.Contains(dr("ad").ToString) Then
+                            ComboBoxEditSirket.Items.Add(dr("ad").ToString)
                         End If
                     End If
 
@@ -455,8 +453,8 @@ Partial Public Class LOGIN
                     For Each drModul As DataRow In drModuls
 
                         If CDate(dr("kapanistarihi")).Day = 1 And CDate(dr("kapanistarihi")).Month = 1 And CDate(dr("kapanistarihi")).Year = 1900 Then
-                            If Not ComboBoxEditSirket.Items.Contains(CStr(dr("ad").ToString)) Then
-                                ComboBoxEditSirket.Items.Add(CStr(dr("ad").ToString))
+                            If Not ComboBoxEditSirket.Items.Contains(dr("ad").ToString) Then
+                                ComboBoxEditSirket.Items.Add(dr("ad").ToString)
                             End If
                         End If
 
@@ -474,7 +472,7 @@ Partial Public Class LOGIN
 
     End Sub
 
-    Private Sub ComboBox_EditValueChanged(sender As Object, e As EventArgs) Handles ComboBoxEditServer2.SelectedIndexChanged, ComboBoxEditServer1.SelectedIndexChanged
+    Private Sub ComboBoxEditServer_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxEditServer2.SelectedIndexChanged, ComboBoxEditServer1.SelectedIndexChanged
         If Not ekranaAliniyor Then
             SunucuDurumunuKaydet()
         End If

@@ -263,8 +263,8 @@ Partial Public Class LOGIN
             With tmpServ
                 .Credentials = LogonCredentials
                 ' The service URL is a plain concatenation of the server address and
-                ' defaultServisUrl1, with no separator added.
-                .Url = WebServers(I) & defaultServisUrl1
+                ' merkezServisUrl, with no separator added.
+                .Url = WebServers(I) & merkezServisUrl
                 ' PreAuthenticate sends the credentials with the first request instead of waiting
                 ' for an authentication challenge.
                 .PreAuthenticate = True
@@ -334,7 +334,7 @@ Partial Public Class LOGIN
             tmpServ = New xmlServisYonetim.Velvoro
             With tmpServ
                 .Credentials = LogonCredentials
-                .Url = WebServers(I) & defaultServisUrl1
+                .Url = WebServers(I) & merkezServisUrl
                 .PreAuthenticate = True
             End With
             Try
@@ -435,8 +435,8 @@ Partial Public Class LOGIN
 
                 ' Databases to check, separated by ";". To check another database, append its name
                 ' here.
-                Dim sql = "pmSISTEM;pmOTEL"
-                For Each databasename As String In sql.Split(";")
+                Dim veritabanlari = "pmSISTEM;pmOTEL"
+                For Each databasename As String In veritabanlari.Split(";")
                     ' Each database has its own Try, so one failing database is reported and the
                     ' loop goes on to the next.
                     Try

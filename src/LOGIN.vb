@@ -34,7 +34,7 @@ Partial Public Class LOGIN
     Friend WithEvents chkTestEnvironment As CheckBox
 
     ''' <summary>
-    ''' Byte limits this value to 0 through 255; a larger assignment overflows instead of wrapping.
+    ''' The POS box that last had focus: 1 for MyTextBox1 (user), 2 for MyTextBox2 (password).
     ''' </summary>
     Dim hangiTextBoxdayim As Byte
 

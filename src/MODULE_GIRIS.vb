@@ -20,9 +20,9 @@ Module MODULE_GIRIS
 
     Friend BosAlanUyarisi As String = "Devam edebilmek için bu alana bilgi girişi yapmak zorundasınız!"
 
-    Friend defaultServisUrl1 As String = "/Velvoro/VelvoroYonetim.asmx"
+    Friend merkezServisUrl As String = "/Velvoro/VelvoroYonetim.asmx"
 
-    Friend defaultServisUrl2 As String = "/Velvoro/VelvoroYonetim.asmx"
+    Friend yerelServisUrl As String = "/Velvoro/VelvoroYonetim.asmx"
 
 #Region "Windows Application Public Variables"
     Friend modulAdi As String = ""
@@ -46,9 +46,9 @@ Module MODULE_GIRIS
 #Region "Application Vars"
 
 #Region "Skins"
-    Friend skins1() As String = New String() {"DevExpress Style", "DevExpress Dark Style", "VS2010", "Seven Classic", "Office 2010 Blue", "Office 2010 Black", "Office 2010 Silver", "Office 2013", "Office 2013 Light Gray", "Office 2013 Dark Gray", "Visual Studio 2013 Blue", "Visual Studio 2013 Light", "Visual Studio 2013 Dark", "Coffee", "Liquid Sky", "London Liquid Sky", "Glass Oceans", "Stardust", "Xmas 2008 Blue", "Springtime", "Summer 2008", "Valentine", "McSkin", "Pumpkin", "Dark Side", "Foggy", "High Contrast", "Seven", "Sharp", "Sharp Plus", "The Asphalt World", "Whiteprint", "Blueprint", "Caramel", "Money Twins", "Lilian", "iMaginary", "Black", "Blue", "Office 2007 Blue", "Office 2007 Black", "Office 2007 Silver", "Office 2007 Green", "Office 2007 Pink", "Darkroom", "Metropolis Dark", "Metropolis"}
+    Friend skinsIngilizce() As String = New String() {"DevExpress Style", "DevExpress Dark Style", "VS2010", "Seven Classic", "Office 2010 Blue", "Office 2010 Black", "Office 2010 Silver", "Office 2013", "Office 2013 Light Gray", "Office 2013 Dark Gray", "Visual Studio 2013 Blue", "Visual Studio 2013 Light", "Visual Studio 2013 Dark", "Coffee", "Liquid Sky", "London Liquid Sky", "Glass Oceans", "Stardust", "Xmas 2008 Blue", "Springtime", "Summer 2008", "Valentine", "McSkin", "Pumpkin", "Dark Side", "Foggy", "High Contrast", "Seven", "Sharp", "Sharp Plus", "The Asphalt World", "Whiteprint", "Blueprint", "Caramel", "Money Twins", "Lilian", "iMaginary", "Black", "Blue", "Office 2007 Blue", "Office 2007 Black", "Office 2007 Silver", "Office 2007 Green", "Office 2007 Pink", "Darkroom", "Metropolis Dark", "Metropolis"}
 
-    Friend skins2() As String = New String() {"Rüya", "Demir", "VS2010", "Windows 7 Klasik", "Office 2010 Mavi", "Office 2010 Siyah", "Office 2010 Gümüş", "Office 2013", "Office 2013 Açık Gri", "Office 2013 Koyu Gri", "Visual Studio 2013 Mavi", "Visual Studio 2013 Açık", "Visual Studio 2013 Siyah", "Kahve", "Nehir", "Londra", "Okyanus", "Duman", "Yılbaşı", "Bahar", "Yaz", "Aşk", "Macintosh", "Cadı", "Gece", "Sis", "Kontrast", "Yedi", "Keskin", "Daha Keskin", "Asfalt", "Fotokopi", "Ozalit", "Karamel", "İkizler", "Leylak", "Hayal", "Siyah", "Mavi", "Office Mavi", "Office Siyah", "Office Gümüş", "Office Yeşil", "Office Pembe", "Kül", "Metropolis Siyah", "Metropolis"}
+    Friend skinsTurkce() As String = New String() {"Rüya", "Demir", "VS2010", "Windows 7 Klasik", "Office 2010 Mavi", "Office 2010 Siyah", "Office 2010 Gümüş", "Office 2013", "Office 2013 Açık Gri", "Office 2013 Koyu Gri", "Visual Studio 2013 Mavi", "Visual Studio 2013 Açık", "Visual Studio 2013 Siyah", "Kahve", "Nehir", "Londra", "Okyanus", "Duman", "Yılbaşı", "Bahar", "Yaz", "Aşk", "Macintosh", "Cadı", "Gece", "Sis", "Kontrast", "Yedi", "Keskin", "Daha Keskin", "Asfalt", "Fotokopi", "Ozalit", "Karamel", "İkizler", "Leylak", "Hayal", "Siyah", "Mavi", "Office Mavi", "Office Siyah", "Office Gümüş", "Office Yeşil", "Office Pembe", "Kül", "Metropolis Siyah", "Metropolis"}
 #End Region
 
 #Region "Login Functionality"
@@ -152,11 +152,11 @@ Module MODULE_GIRIS
 
     Public Function GetLocalIp() As String
         Dim strLocalIp As String = "Yok"
-        Dim strHost As Net.IPHostEntry = Net.Dns.GetHostEntry(Net.Dns.GetHostName())
-        Dim strIP As Integer
+        Dim hostBilgisi As Net.IPHostEntry = Net.Dns.GetHostEntry(Net.Dns.GetHostName())
+        Dim ipSirasi As Integer
         Try
-            For strIP = 0 To strHost.AddressList.GetUpperBound(0)
-                strLocalIp = strHost.AddressList(strIP).ToString
+            For ipSirasi = 0 To hostBilgisi.AddressList.GetUpperBound(0)
+                strLocalIp = hostBilgisi.AddressList(ipSirasi).ToString
                 If strLocalIp.Contains(":") = False Then
                     Exit For
                 End If
@@ -357,18 +357,9 @@ Module MODULE_GIRIS
             d = tarih.Replace("/", ".").Split("."c)
             Select Case d.Length
                 Case 3
-                    Dim s1 As String = d(0)
-                    Dim s2 As String = d(1)
-                    Dim s3 As String = d(2)
-                    Return New Date(CInt(s3), CInt(s2), CInt(s1))
+                    Return New Date(CInt(d(2)), CInt(d(1)), CInt(d(0)))
                 Case 6
-                    Dim s1 As String = d(0)
-                    Dim s2 As String = d(1)
-                    Dim s3 As String = d(2)
-                    Dim s4 As String = d(3)
-                    Dim s5 As String = d(4)
-                    Dim s6 As String = d(5)
-                    Return New Date(CInt(s3), CInt(s2), CInt(s1), CInt(s4), CInt(s5), CInt(s6))
+                    Return New Date(CInt(d(2)), CInt(d(1)), CInt(d(0)), CInt(d(3)), CInt(d(4)), CInt(d(5)))
                 Case Else
                     Return Nothing
             End Select
@@ -543,8 +534,8 @@ Module MODULE_GIRIS
     ''' <param name="baslik">Dialog başlığı için</param>
     Public Function MyInputBox(ByVal aciklama As String, baslik As String, dil As String) As String
         Dim myForm As New InputBoxControl(baslik, aciklama, dil)   ' Create a new instance of the form to be displayed.
-        Dim dderg As DialogResult = myForm.ShowDialog()   ' Display the form as a modal dialog box. 
-        If dderg <> Windows.Forms.DialogResult.OK Then
+        Dim dialogSonucu As DialogResult = myForm.ShowDialog()   ' Display the form as a modal dialog box. 
+        If dialogSonucu <> Windows.Forms.DialogResult.OK Then
             Return ""
         Else
             Return myForm.TextBoxDeger.Text

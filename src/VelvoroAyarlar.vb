@@ -39,7 +39,7 @@ Public Class VelvoroAyarlar
         Me.Dil = Ayar.Dil
         Me.Gorunum = Ayar.Gorunum
         Me.MerkezSunucu = Ayar.MerkezSunucu
-        Me.YerelSunucu = ayar.YerelSunucu
+        Me.YerelSunucu = Ayar.YerelSunucu
         Me.Sunucular = Ayar.Sunucular
         Me.Giris = Ayar.Giris
         Me.LocalSql = Ayar.LocalSql
