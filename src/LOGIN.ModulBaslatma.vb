@@ -209,7 +209,7 @@ Partial Public Class LOGIN
         Dim inputCH As Char() = input.ToCharArray
 
         For i As Integer = 0 To inputCH.Length - 1
-            If Not Char.IsNumber(inputCH(i)) AndAlso CStr(inputCH(i)) <> "." Then
+            If Not Char.IsNumber(inputCH(i)) AndAlso inputCH(i) <> "."c Then
                 inputCH(i) = "."c
             End If
         Next
